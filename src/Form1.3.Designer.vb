@@ -1,0 +1,60 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Shw_Co_lbl_Chk As System.Windows.Forms.CheckBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents Lattice2 As Lattice
+    Friend WithEvents TxtCmplx As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnPlt As System.Windows.Forms.Button
+    Friend WithEvents labl23 As System.Windows.Forms.Label
+    Friend WithEvents label0 As System.Windows.Forms.Label
+    Friend WithEvents Abs_z As System.Windows.Forms.Label
+    Friend WithEvents Theta As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents LblCmplx As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Range As System.Windows.Forms.Label
+    Friend WithEvents even_odd As System.Windows.Forms.Label
+    Friend WithEvents sym As System.Windows.Forms.Label
+    Friend WithEvents mono As System.Windows.Forms.Label
+    Friend WithEvents cmplxrt2 As System.Windows.Forms.Label
+    Friend WithEvents cmplxrt1 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents EqtnMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents derivative As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Max_c As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Max_b As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Max_a As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents TrkBr_c As System.Windows.Forms.TrackBar
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents TrkBr_b As System.Windows.Forms.TrackBar
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TrkBr_a As System.Windows.Forms.TrackBar
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_c As System.Windows.Forms.Label
+    Friend WithEvents Lbl_b As System.Windows.Forms.Label
+    Friend WithEvents Lbl_a As System.Windows.Forms.Label
+    Friend WithEvents Rst As System.Windows.Forms.Button
+    Friend WithEvents Solve As System.Windows.Forms.Button
+    Friend WithEvents Feedback As System.Windows.Forms.Label
+
+End Class
