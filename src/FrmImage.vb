@@ -1,0 +1,34 @@
+Imports System.Drawing.Imaging
+
+''' <summary>
+''' Takes a control's image as it shows on screen, for saving, copying and printing. The screen is
+''' read rather than the control asked to draw itself, because Lattice draws its curve on Panel1
+''' through CreateGraphics, which Control.DrawToBitmap does not catch.
+''' </summary>
+Module FrmImage
+    Public m_PrintBitmap As Bitmap
+
+    ''' <summary>
+    ''' Lets the control repaint first, so a menu or dialog that has just closed over it is not in
+    ''' the image. With bring_to_front the control's window is raised above the others while the
+    ''' screen is read, as a print preview stands over it when printing.
+    ''' </summary>
+    Public Function GetFormImage(ByVal ctrl As Control, ByVal bring_to_front As Boolean) As Bitmap
+        Dim front As Form = Form.ActiveForm
+        If bring_to_front Then ctrl.FindForm.BringToFront()
+        Application.DoEvents()
+        ctrl.Refresh()
+        Dim bmp As New Bitmap(ctrl.Width, ctrl.Height)
+        Using g As Graphics = Graphics.FromImage(bmp)
+            g.CopyFromScreen(ctrl.PointToScreen(Point.Empty), Point.Empty, ctrl.Size)
+        End Using
+        If bring_to_front AndAlso front IsNot Nothing Then front.BringToFront()
+        Return bmp
+    End Function
+
+    Public Sub SaveFormImage(ByVal ctrl As Control, ByVal fileName As String, ByVal bring_to_front As Boolean, ByVal format As ImageFormat)
+        Using bmp As Bitmap = GetFormImage(ctrl, bring_to_front)
+            bmp.Save(fileName, format)
+        End Using
+    End Sub
+End Module

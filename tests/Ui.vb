@@ -1,0 +1,65 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's windows from a test as a user would: shows Form1, types into its boxes,
+''' and answers the message boxes and dialogs that the program opens.
+''' </summary>
+Module Ui
+    ''' <summary>A shown main window, with the About splash already gone.</summary>
+    Function ShowForm1() As Equation_Untie.Form1
+        Dim f As New Equation_Untie.Form1
+        f.Show()
+        Application.DoEvents()
+        Invoke(f, "Start_Tick", Nothing, EventArgs.Empty)
+        Return f
+    End Function
+
+    ''' <summary>Calls one of the program's own private handlers.</summary>
+    Function Invoke(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
+        Return target.GetType.GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Function
+
+    ''' <summary>
+    ''' Presses each key in a text box: its KeyPress handlers run, and a key that they leave is
+    ''' typed at the caret.
+    ''' </summary>
+    Sub Press(ByVal box As TextBox, ByVal keys As String)
+        For Each k As Char In keys
+            Dim e As New KeyPressEventArgs(k)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
+            If e.KeyChar = ChrW(8) Then
+                If box.SelectionStart > 0 Then box.Text = box.Text.Remove(box.SelectionStart - 1, 1) : box.Select(box.TextLength, 0)
+            ElseIf e.KeyChar <> ChrW(0) Then
+                box.SelectedText = e.KeyChar
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action; the first modal window it opens is answered with the given result. Returns
+    ''' that window's caption, or Nothing when none opened.
+    ''' </summary>
+    Function Answer(ByVal result As DialogResult, ByVal action As Action) As String
+        Dim caption As String = Nothing
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal AndAlso caption Is Nothing AndAlso Not TypeOf f Is PrintPreviewDialog Then
+                                       caption = f.Text
+                                       f.DialogResult = result
+                                       t.Stop()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+        End Try
+        Return caption
+    End Function
+End Module
