@@ -305,20 +305,10 @@ Partial Public Class Form1
 #Region ":: Printing"
     Private Sub Document_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles Document.PrintPage
         Try
-            'Selecting the graph/sketch selected.
-            TabControl1.SelectTab(0)
             ' PrntFrm is used only as a layout template. Each control's position is scaled from
             ' form size to page size. For example, X = 320 on a 640-wide form with an 850-wide
-            ' page is drawn at 425.
+            ' page is drawn at 425. Its picture was chosen when the print button was pressed.
             Dim PrntFrmINSTANCE As PrntFrm = PrntFrm
-            ' This dialog runs inside PrintPage, so it appears every time the page is rendered,
-            ' for example once for the preview and again when printing from it.
-            If Dialog_Graph_Sketch.ShowDialog = DialogResult.OK Then
-                PrntFrmINSTANCE.PictureBox1.BackgroundImage = FrmImage.GetFormImage(Lattice1, True)
-            Else
-                TabControl1.SelectTab(1)
-                PrntFrmINSTANCE.PictureBox1.BackgroundImage = Graphing1.PB.Image
-            End If
             'getting the same text and data. 
             PrntFrmINSTANCE.LblShw.Text = LblShw.Text
             PrntFrmINSTANCE.smaller.Text = smaller.Text
@@ -355,7 +345,6 @@ Partial Public Class Form1
             e.Graphics.DrawImage(PrntFrmINSTANCE.PictureBox3.BackgroundImage, xo, yo)
 
             PrntFrmINSTANCE = Nothing
-            e.Graphics.Dispose()
             ' The whole report fits on one page.
             e.HasMorePages = False
         Catch ex As Exception
@@ -367,6 +356,17 @@ Partial Public Class Form1
         Try
             ' With no installed printer the preview is never opened.
             If PrinterSettings.InstalledPrinters.Count > 0 Then
+                ' The choice is asked and the picture taken before the preview opens: the preview
+                ' renders the page from its own Paint, which a dialog inside PrintPage would run
+                ' again and so start a second rendering over the first.
+                'Selecting the graph/sketch selected.
+                TabControl1.SelectTab(0)
+                If Dialog_Graph_Sketch.ShowDialog = DialogResult.OK Then
+                    PrntFrm.PictureBox1.BackgroundImage = FrmImage.GetFormImage(Lattice1, True)
+                Else
+                    TabControl1.SelectTab(1)
+                    PrntFrm.PictureBox1.BackgroundImage = Graphing1.PB.Image
+                End If
                 Preview.Document = Document
                 Preview.ShowDialog()
             Else

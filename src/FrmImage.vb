@@ -9,13 +9,21 @@ Module FrmImage
     Public m_PrintBitmap As Bitmap
 
     ''' <summary>
-    ''' Lets the control repaint first, so a menu or dialog that has just closed over it is not in
-    ''' the image. With bring_to_front the control's window is raised above the others while the
-    ''' screen is read, as a print preview stands over it when printing.
+    ''' Scrolls the control into view and lets it repaint first, so a menu or dialog that has just
+    ''' closed over it is not in the image. With bring_to_front the control's window is raised above the others while the
+    ''' screen is read, for printing, where other windows may stand over it.
     ''' </summary>
     Public Function GetFormImage(ByVal ctrl As Control, ByVal bring_to_front As Boolean) As Bitmap
         Dim front As Form = Form.ActiveForm
-        If bring_to_front Then ctrl.FindForm.BringToFront()
+        Dim frm As Form = ctrl.FindForm
+        If bring_to_front Then frm.BringToFront()
+        ' The form's direct child that holds the control is scrolled into view, as Mono's
+        ' ScrollControlIntoView judges a control by its place in its own parent.
+        Dim child As Control = ctrl
+        While child.Parent IsNot frm
+            child = child.Parent
+        End While
+        frm.ScrollControlIntoView(child)
         Application.DoEvents()
         ctrl.Refresh()
         Dim bmp As New Bitmap(ctrl.Width, ctrl.Height)

@@ -547,7 +547,7 @@ Public Class Lattice
             Dim p As System.Drawing.Pen    ' Main Drawing Color
             Dim g As Graphics = Panel1.CreateGraphics
             ' The drawing goes straight onto Panel1 through CreateGraphics and is not kept, so it
-            ' has to be redone on every control Paint. Sending Panel1 back keeps the label panels
+            ' has to be redone on every Paint of Panel1. Sending Panel1 back keeps the label panels
             ' and markers above it.
             Panel1.SendToBack()     ' we must clear the paper before use it
             g.Clear(Color.White)
@@ -783,7 +783,7 @@ Public Class Lattice
 
 #Region "Saving_Related Things"
     ' this subroutine is used to paint in the righet panel in saving
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         Graph_Paint()
     End Sub
 

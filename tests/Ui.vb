@@ -38,18 +38,19 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs the action; the first modal window it opens is answered with the given result. Returns
-    ''' that window's caption, or Nothing when none opened.
+    ''' Runs the action; each modal window it opens is answered in turn with the next result.
+    ''' Returns the captions of the windows answered.
     ''' </summary>
-    Function Answer(ByVal result As DialogResult, ByVal action As Action) As String
-        Dim caption As String = Nothing
-        Dim t As New Timer With {.Interval = 200}
+    Function Answer(ByVal action As Action, ParamArray results() As DialogResult) As List(Of String)
+        Dim captions As New List(Of String)
+        Dim answered As New List(Of Form)
+        Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If f.Modal AndAlso caption Is Nothing AndAlso Not TypeOf f Is PrintPreviewDialog Then
-                                       caption = f.Text
-                                       f.DialogResult = result
-                                       t.Stop()
+                                   If f.Modal AndAlso Not answered.Contains(f) AndAlso captions.Count < results.Length Then
+                                       answered.Add(f)
+                                       captions.Add(f.Text)
+                                       f.DialogResult = results(captions.Count - 1)
                                        Exit For
                                    End If
                                Next
@@ -60,6 +61,6 @@ Module Ui
         Finally
             t.Stop()
         End Try
-        Return caption
+        Return captions
     End Function
 End Module
