@@ -172,7 +172,7 @@ Partial Public Class Form1
             D = B ^ 2 - 4 * A * C
             If D > 0 Then
                 ' r2 < r1 only when A > 0. For example A = 1, B = -3, C = 2 gives D = 1, r1 = 2,
-                ' r2 = 1 and "-ve ; x ϵ ]1,2[". With A < 0 the order of r1 and r2 flips.
+                ' r2 = 1 and "-ve ; x ϵ ]1,2[". With A < 0 r1 is the smaller root, so it comes first.
                 Dim r1 As Double = (-B + Math.Sqrt(D)) / (2 * A)
                 Dim r2 As Double = (-B - Math.Sqrt(D)) / (2 * A)
                 Select Case A
@@ -181,9 +181,9 @@ Partial Public Class Form1
                         smaller.Text = "-ve ; x ϵ ]" & r2.ToString("0.##") & "," & r1.ToString("0.##") & "["
                         equal.Text = "= 0 ; x ϵ {" & r2.ToString("0.##") & "," & r1.ToString("0.##") & "}"
                     Case Is < 0
-                        smaller.Text = "-ve ; x ϵ R- [" & r2.ToString("0.##") & "," & r1.ToString("0.##") & "]"
-                        bigger.Text = "+ve ; x ϵ ]" & r2.ToString("0.##") & "," & r1.ToString("0.##") & "["
-                        equal.Text = "= 0 ; x ϵ {" & r2.ToString("0.##") & "," & r1.ToString("0.##") & "}"
+                        smaller.Text = "-ve ; x ϵ R- [" & r1.ToString("0.##") & "," & r2.ToString("0.##") & "]"
+                        bigger.Text = "+ve ; x ϵ ]" & r1.ToString("0.##") & "," & r2.ToString("0.##") & "["
+                        equal.Text = "= 0 ; x ϵ {" & r1.ToString("0.##") & "," & r2.ToString("0.##") & "}"
                 End Select
             ElseIf D < 0 Then
                 Select Case A

@@ -106,7 +106,7 @@ Partial Public Class Form1
                 Abs_z.Text = len.ToString("0.######")
                 LblCmplx.Text = TxtCmplx.Text
             ElseIf comp.Contains("-") And Not comp.IndexOf("-") = 0 And comp.Contains("-i") Then 'a-bi , bcoefficent  = 1
-                num1 = Val(comp)
+                num1 = Val(TxtCmplx.Text)
                 num2 = -1
                 Theta.Text = Cdeg(get_angle(num1, num2))
                 Lattice2.Cmplx_Grph(num1, num2)
@@ -417,7 +417,7 @@ Partial Public Class Form1
         If c Then
             TxtEqutn.Text &= "+" & c
         End If
-        If a = b = c = 0 Then
+        If a = 0 And b = 0 And c = 0 Then
             TxtEqutn.Text = 0
         End If
 

@@ -38,22 +38,23 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Runs the action; each modal window it opens is answered in turn with the next result.
-    ''' Returns the captions of the windows answered.
+    ''' Runs the action; each modal window it opens, the newest first, is handed in turn to the next step, which does
+    ''' what a user would there. Returns the captions of the windows handled.
     ''' </summary>
-    Function Answer(ByVal action As Action, ParamArray results() As DialogResult) As List(Of String)
+    Function Answer(ByVal action As Action, ParamArray steps() As Action(Of Form)) As List(Of String)
         Dim captions As New List(Of String)
-        Dim answered As New List(Of Form)
+        Dim handled As New List(Of Form)
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
+                               Dim last As Form = Nothing
                                For Each f As Form In Application.OpenForms
-                                   If f.Modal AndAlso Not answered.Contains(f) AndAlso captions.Count < results.Length Then
-                                       answered.Add(f)
-                                       captions.Add(f.Text)
-                                       f.DialogResult = results(captions.Count - 1)
-                                       Exit For
-                                   End If
+                                   If f.Modal AndAlso f.Visible Then last = f
                                Next
+                               If last IsNot Nothing AndAlso Not handled.Contains(last) AndAlso captions.Count < steps.Length Then
+                                   handled.Add(last)
+                                   captions.Add(last.Text)
+                                   steps(captions.Count - 1)(last)
+                               End If
                            End Sub
         t.Start()
         Try
@@ -62,5 +63,21 @@ Module Ui
             t.Stop()
         End Try
         Return captions
+    End Function
+
+    ''' <summary>A step that closes the window with the given answer.</summary>
+    Function Reply(ByVal result As DialogResult) As Action(Of Form)
+        Return Sub(f) f.DialogResult = result
+    End Function
+
+    ''' <summary>How many pixels of the image are dark, as the curve is.</summary>
+    Function DarkPixels(ByVal img As Bitmap, ByVal area As Rectangle) As Integer
+        Dim n As Integer
+        For x As Integer = area.Left To Math.Min(area.Right, img.Width) - 1
+            For y As Integer = area.Top To Math.Min(area.Bottom, img.Height) - 1
+                If img.GetPixel(x, y).GetBrightness < 0.3 Then n += 1
+            Next
+        Next
+        Return n
     End Function
 End Module

@@ -1,0 +1,42 @@
+Public Class SketchTests
+    <Fact>
+    Sub The_sketch_places_its_markers_by_case_and_Clear_empties_it()
+        Using f = ShowForm1()
+            f.TabControl1.SelectTab(1)
+            Dim g = f.Graphing1
+            f.TxtEqutn.Text = "X²-5X+6"
+            f.Button2.PerformClick()
+            Assert.Equal(New Point(360, 196), g.P1.Location)
+            Assert.Equal(New Point(411, 275), g.V.Location)
+            Assert.True(g.P1.Visible AndAlso g.P2.Visible AndAlso g.V.Visible)
+            Assert.Equal({"(3,0)", "(2,0)", "(2.5,-0.25)"}, {g.ToolTip1.GetToolTip(g.P1), g.ToolTip1.GetToolTip(g.P2), g.ToolTip1.GetToolTip(g.V)})
+            Assert.NotNull(g.PB.Image)
+            g.ClearToolStripMenuItem.PerformClick()
+            Assert.Null(g.PB.Image)
+            Assert.False(g.P1.Visible OrElse g.V.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Each_draw_picks_its_case_and_monotony()
+        Using f = ShowForm1()
+            f.TabControl1.SelectTab(1)
+            Dim g = f.Graphing1
+            Assert.Equal("Increase ; x ϵ ]-∞,-1.5[" & vbNewLine & "Decrease ; x ϵ ]-1.5,∞[", g.Draw_Quad(-1, -3, -2))
+            Assert.Equal(New Point(135, 132), g.V.Location)
+            Assert.Equal("Decrease ; x ϵ ]-∞,1[" & vbNewLine & "Increase ; x ϵ ]1,∞[", g.Draw_Quad(1, -2, 1))
+            Assert.False(g.P1.Visible)
+            Assert.Equal(New Point(271, 277), (g.Draw_SemiQuad(1, -4), g.V.Location).Item2)
+            Assert.Equal("(2,0)", g.ToolTip1.GetToolTip(g.P1))
+            Assert.Equal("Increase ; x ϵ ]-∞,0[" & vbNewLine & "Decrease ; x ϵ ]0,∞[", g.Draw_SemiQuad(-1, -4))
+            Assert.False(g.P1.Visible)
+            Assert.Equal("Decrease in R", g.Draw_Linear(-2, 4))
+            Assert.Equal(New Point(271, 75), g.P1.Location)
+            Assert.False(g.V.Visible)
+            Assert.Equal("Increase in R", g.Draw_Linear(3, 0))
+            Assert.True(g.V.Visible AndAlso Not g.P1.Visible)
+            Assert.Equal("Constant in R", g.Draw_Consant(-2))
+            Assert.Equal(New Point(271, 301), g.V.Location)
+        End Using
+    End Sub
+End Class
