@@ -10,11 +10,10 @@ Module FrmImage
 
     ''' <summary>
     ''' Scrolls the control into view and lets it repaint first, so a menu or dialog that has just
-    ''' closed over it is not in the image. With bring_to_front the control's window is raised above the others while the
-    ''' screen is read, for printing, where other windows may stand over it.
+    ''' closed over it is not in the image. With bring_to_front, used for printing, the control's
+    ''' window is first raised above the others.
     ''' </summary>
     Public Function GetFormImage(ByVal ctrl As Control, ByVal bring_to_front As Boolean) As Bitmap
-        Dim front As Form = Form.ActiveForm
         Dim frm As Form = ctrl.FindForm
         If bring_to_front Then frm.BringToFront()
         ' The form's direct child that holds the control is scrolled into view, as Mono's
@@ -30,7 +29,6 @@ Module FrmImage
         Using g As Graphics = Graphics.FromImage(bmp)
             g.CopyFromScreen(ctrl.PointToScreen(Point.Empty), Point.Empty, ctrl.Size)
         End Using
-        If bring_to_front AndAlso front IsNot Nothing Then front.BringToFront()
         Return bmp
     End Function
 
