@@ -12,9 +12,7 @@ Public Class HelpDialog
     Private Const n7 As String = "Thanks for those who helped me by technical instructions or those who encouraged me and gave me enthusiasm.\n\nSpecial thanks to :\n\tMr. Peter Brown (Idea inspirator)\n\tMr. Thomas Green (Math instructor)"
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' Dispose closes the dialog and releases it, so this instance cannot be shown again;
-        ' callers need a new HelpDialog each time.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect

@@ -135,8 +135,7 @@ Public Class Table
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.Text = "Table"
-        ' After Dispose this instance cannot be shown again.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub TxtStp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtStp.TextChanged, TxtStrt.TextChanged, TxtLst.TextChanged

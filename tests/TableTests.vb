@@ -15,12 +15,15 @@ Public Class TableTests
             f.TxtEqutn.Text = "X²-3X+2"
             f.Button2.PerformClick()
             Dim t As Equation_Untie.Table = Nothing
+            Dim caption As String = Nothing
             Answer(Sub() f.Mk_Tbl.PerformClick(), Sub(w)
                                                       Fill("1", "5", "0.5")(w)
                                                       t = CType(w, Equation_Untie.Table)
-                                                      w.DialogResult = DialogResult.Cancel
+                                                      caption = t.Text
+                                                      t.Cancel_Button.PerformClick()
                                                   End Sub)
-            Assert.Equal("Table - x²-3x+2", t.Text)
+            Assert.Equal("Table - x²-3x+2", caption)
+            Assert.True(f.Enabled)
             Dim rows = CType(t.DataGridView1.DataSource, DataTable).Rows
             Assert.Equal(9, rows.Count)
             Assert.Equal({"1.5", "-0.25"}, {rows(1)(0), rows(1)(1)})
@@ -43,7 +46,7 @@ Public Class TableTests
                    Fill("5", "1", "-1")(w)
                    captions.Add(t.NumRws.Text & " " & t.sumfx.Text)
                    Fill("a", "1", "1", Reply(DialogResult.OK))(w)
-                   w.DialogResult = DialogResult.Cancel
+                   t.Cancel_Button.PerformClick()
                End Sub)
         Assert.Equal("False", captions(0))
         Assert.Equal("Null value", captions(1))
