@@ -404,6 +404,7 @@ Public Class Lattice
                         value_Rnd = 5
                         Install_X(max_r, 5)
                     End If
+                    Install_Y(vy, value_Rnd2)
 
                     ' Workout graphing points 
                     max_x = XLblValues(8) + XLblValues(0)

@@ -1,8 +1,18 @@
 Imports System.Drawing.Imaging
 
 Public Class GraphTests
+    ''' <summary>
+    ''' Whether the drawn curve passes within 2 pixels of (x, y): the distance to the nearest of
+    ''' the segments between its points, however far apart the scale sets them.
+    ''' </summary>
     Private Shared Function Near(ByVal l As Equation_Untie.Lattice, ByVal x As Integer, ByVal y As Integer) As Boolean
-        Return l.Pnt.Any(Function(p) Math.Abs(p.X - x) <= 1 AndAlso Math.Abs(p.Y - y) <= 2)
+        For i As Integer = 0 To l.Pnt.Length - 2
+            Dim p = l.Pnt(i)
+            Dim dx As Double = l.Pnt(i + 1).X - p.X, dy As Double = l.Pnt(i + 1).Y - p.Y
+            Dim t As Double = If(dx = 0 AndAlso dy = 0, 0, Math.Max(0, Math.Min(1, ((x - p.X) * dx + (y - p.Y) * dy) / (dx * dx + dy * dy))))
+            If Math.Sqrt((p.X + t * dx - x) ^ 2 + (p.Y + t * dy - y) ^ 2) <= 2 Then Return True
+        Next
+        Return False
     End Function
 
     <Fact>
@@ -18,6 +28,12 @@ Public Class GraphTests
                 Assert.True(b.Visible)
                 Assert.True(Near(l, b.Left + 3, b.Top + 3), b.Name)
             Next
+            ' The y labels follow the curve's scale: the label at the vertex marker, counted in
+            ' 20-pixel steps below the axis, and the pointer readout there.
+            Dim steps As Integer = (l.BtnV.Top + 3 - 200) \ 20
+            Assert.Equal("-0.25", l.Controls.Find("YN" & steps, True)(0).Text)
+            Invoke(l, "lattice_MouseMove", l, New MouseEventArgs(MouseButtons.None, 0, l.BtnV.Left + 3, l.BtnV.Top + 3, 0))
+            Assert.EndsWith(" , -0.25", l.ToolTip1.GetToolTip(l))
         End Using
     End Sub
 
