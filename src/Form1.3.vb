@@ -277,6 +277,8 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             Me.Opacity = 0
+            ' Mono shows its own text box menu until ContextMenu is set; then EqtnMenuStrip1 opens.
+            TxtEqutn.ContextMenu = Nothing
             About.Show()
             Start.Start()
             ' This makes ApplyChange run again whenever the screen resolution changes.

@@ -65,6 +65,31 @@ Module Ui
         Return captions
     End Function
 
+    ''' <summary>
+    ''' Moves the X pointer to a point of the control and clicks the mouse button there (1 left,
+    ''' 3 right), as a user's hand would, then lets the program answer. A menu that holds the
+    ''' program in a loop of its own is closed with Escape after two seconds.
+    ''' </summary>
+    Sub ClickAt(ByVal c As Control, ByVal p As Point, ByVal button As Integer)
+        Dim s = c.PointToScreen(p)
+        Dim guard As New Timer With {.Interval = 2000}
+        AddHandler guard.Tick, Sub()
+                                   guard.Stop()
+                                   Process.Start("xdotool", "key Escape").WaitForExit()
+                               End Sub
+        guard.Start()
+        Using x = Process.Start("xdotool", String.Format("mousemove {0} {1} click {2}", s.X, s.Y, button))
+            While Not x.HasExited
+                Application.DoEvents()
+            End While
+        End Using
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(25)
+        Next
+        guard.Stop()
+    End Sub
+
     ''' <summary>A step that closes the window with the given answer.</summary>
     Function Reply(ByVal result As DialogResult) As Action(Of Form)
         Return Sub(f) f.DialogResult = result

@@ -29,10 +29,14 @@ Public Class WriteTests
                 b.PerformClick()
             Next
             Assert.Equal("X²-3X+20", f.TxtEqutn.Text)
-            f.CopyToolStripMenuItem.PerformClick()
-            Assert.Equal("x²-3x+20", Clipboard.GetText())
             f.NumDel.PerformClick()
             Assert.Equal("X²-3X+2", f.TxtEqutn.Text)
+            Clipboard.Clear()
+            ClickAt(f.TxtEqutn, New Point(20, 10), 3)
+            Assert.True(f.EqtnMenuStrip1.Visible)
+            Dim copy = f.CopyToolStripMenuItem.Bounds
+            ClickAt(f.EqtnMenuStrip1, New Point(copy.X + copy.Width \ 2, copy.Y + copy.Height \ 2), 1)
+            Assert.Equal("x²-3x+2", Clipboard.GetText())
             f.TxtEqutn.Text &= "12345678901234"
             f.Num5.PerformClick()
             Assert.Equal(21, f.TxtEqutn.TextLength)
