@@ -372,7 +372,7 @@ Public Class Lattice
 
 
                     ' The signed vertex value has already gone into the tooltip. From here vy is a
-                    ' magnitude used as the y scale, and it gets its sign back further down.
+                    ' magnitude used as the y scale.
                     vy = Math.Abs(vy)
                     If (Math.Abs(vy) <= 5) Then       ' Setting labels values for y axis & 
                         value_Rnd2 = Rnd.Next(1, 3)
@@ -391,6 +391,7 @@ Public Class Lattice
                         Install_X(max_r, value_Rnd)
 
                         ' get max_y value
+                        max_x = XLblValues(8) + XLblValues(0)
                         max_Y = Get_Bigger(a * (max_x ^ 2) + b * max_x + c, _
                                            a * ((-1 * max_x) ^ 2) + b * (-1 * max_x) + c)
                         max_Y = Math.Abs(max_Y)
@@ -425,12 +426,10 @@ Public Class Lattice
                     ' setting the location of roots and vertex buttons
                     BtnR1.Location = New Point(CInt(272 + ((r_max * (value_Rnd * 27.5)) / Math.Abs(max_r))), 200 - 3)
                     BtnR2.Location = New Point(CInt(272 + ((r_min * (value_Rnd * 27.5)) / Math.Abs(max_r))), 200 - 3)
-                    ' vy gets its sign back so the vertex marker lands value_Rnd2 label steps
-                    ' above or below the axis. For example, a vertex value of -4 with value_Rnd2 =
-                    ' 2 gives y = 197 + 40 = 237.
-                    vy = (a * (vx ^ 2)) + (b * vx) + c
+                    ' The vertex marker goes on the curve's own y scale, vy. For example, a vertex
+                    ' value of -4 with vy = 4 and value_Rnd2 = 2 gives y = 197 + 40 = 237.
                     BtnV.Location = New Point(CInt(272 + ((vx * (value_Rnd * 27.5)) / Math.Abs(max_r))), _
-                                              CInt(200 - 3 - (vy * value_Rnd2 * 20) / Math.Abs(vy)))
+                                              CInt(200 - 3 - (((a * (vx ^ 2)) + (b * vx) + c) * value_Rnd2 * 20) / Math.Abs(vy)))
                     BtnR1.Visible = True
                     BtnR2.Visible = True
                     BtnV.Visible = True

@@ -34,6 +34,11 @@ Public Class GraphTests
             Assert.Equal("-0.25", l.Controls.Find("YN" & steps, True)(0).Text)
             Invoke(l, "lattice_MouseMove", l, New MouseEventArgs(MouseButtons.None, 0, l.BtnV.Left + 3, l.BtnV.Top + 3, 0))
             Assert.EndsWith(" , -0.25", l.ToolTip1.GetToolTip(l))
+            ' Close roots above 100 get a scale of their own: the highest point on y label 9.
+            f.TxtEqutn.Text = "X²-203X+10302"
+            f.Button2.PerformClick()
+            Assert.InRange(l.Pnt.Min(Function(p) p.Y), 18, 22)
+            Assert.True(Near(l, l.BtnV.Left + 3, l.BtnV.Top + 3))
         End Using
     End Sub
 
