@@ -34,7 +34,7 @@ Partial Public Class Form1
                     Lattice1.Graph(At, Bt, Ct, Val(X_Max.Text), Val(Y_Max.Text))
                 End If
                 Range.Text = "{" & Ct.ToString("0.###") & "}"
-                sym.Text = "(0," & Ct.ToString("0.###") & ")" : cmplxrt1.Text = Nothing : cmplxrt2.Text = Nothing : even_odd.Text = "ƒ is odd" : derivative.Text = "0" : Exit Sub
+                sym.Text = "(0," & Ct.ToString("0.###") & ")" : cmplxrt1.Text = Nothing : cmplxrt2.Text = Nothing : even_odd.Text = "ƒ is even" : derivative.Text = "0" : Exit Sub
             End If
 
             ' Linear form aX+b: no X², a linear X, ends with a digit, and a sign after the first
@@ -349,10 +349,10 @@ Partial Public Class Form1
                     Exit Sub
                 End If
             ElseIf c = "x" Then ' Handeling the lower-case "x" entry:
-                ' A linear X may not repeat or directly follow "²". At the start of the box the
-                ' index is -1, and the exception is swallowed below. The key then goes through and
-                ' TextChanged upper-cases it.
-                If TxtEqutn.Text.Replace(X2, "").Contains("X") Or TxtEqutn.Text(TxtEqutn.SelectionStart - 1) = "²" Then
+                ' A linear X may not repeat or directly follow "²". With no linear X yet and the
+                ' caret at the start of the box the index is -1, and the exception is swallowed
+                ' below. The key then goes through and TextChanged upper-cases it.
+                If TxtEqutn.Text.Replace(X2, "").Contains("X") OrElse TxtEqutn.Text(TxtEqutn.SelectionStart - 1) = "²" Then
                     e.KeyChar = ""
                     Exit Sub
                 Else
@@ -364,7 +364,7 @@ Partial Public Class Form1
 
             If c = "+" And Not TxtEqutn.SelectionStart = 0 Then
                 'Handeling the "Sign entries:
-                TxtEqutn.Select(TxtEqutn.SelectionStart - 1, TxtEqutn.SelectionStart)
+                TxtEqutn.Select(TxtEqutn.SelectionStart - 1, 1)
 
                 ' A sign may not follow another sign or a digit, so a constant can only be the
                 ' last term.
@@ -372,27 +372,27 @@ Partial Public Class Form1
                     e.KeyChar = ""
                 End If
 
-                ' The caret is moved to the end before the key lands, so signs and zeros are
-                ' always appended.
-                TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                ' The caret is put back where it was before the key lands, so signs and zeros
+                ' go in at the caret.
+                TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                 Err.Text = Nothing
                 Exit Sub
             End If
             If c = "-" Then
                 ' At the start of the box Select gets -1 and throws. The catch keeps the key,
                 ' which is how a leading minus gets in.
-                TxtEqutn.Select(TxtEqutn.SelectionStart - 1, TxtEqutn.SelectionStart)
+                TxtEqutn.Select(TxtEqutn.SelectionStart - 1, 1)
                 If TxtEqutn.SelectedText = "+" Or TxtEqutn.SelectedText = "-" Or IsNumeric(TxtEqutn.SelectedText) Then
                     e.KeyChar = ""
                 End If
-                TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                 Err.Text = Nothing
                 Exit Sub
             End If
 
             If c = "0" And Not TxtEqutn.SelectionStart = 0 Then
                 'Handeling the "0" entry:
-                TxtEqutn.Select(TxtEqutn.SelectionStart - 1, TxtEqutn.SelectionStart)
+                TxtEqutn.Select(TxtEqutn.SelectionStart - 1, 1)
 
                 ' A 0 is kept only after a digit, as in "10". At the start of the box it falls
                 ' through to the rejection below, so no typed coefficient or constant begins with
@@ -401,7 +401,7 @@ Partial Public Class Form1
                     e.KeyChar = ""
                 End If
 
-                TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                 Err.Text = Nothing
                 Exit Sub
             End If

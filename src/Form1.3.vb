@@ -27,17 +27,17 @@ Partial Public Class Form1
                     ' At most one linear X is allowed, and it may not directly follow "²".
                     If TxtEqutn.Text.Replace(X2, "").Contains("X") Or (TxtEqutn.SelectionStart <> 0 AndAlso
                                                                        TxtEqutn.Text(TxtEqutn.SelectionStart - 1) = "²") Then Return Nothing Else Return "X"
-                ' Text before the caret is inspected through a selection. The caret is then moved
-                ' back to the end before returning. At the start of the text "+" falls through and
+                ' The character before the caret is inspected through a selection. The caret is
+                ' then put back before returning. At the start of the text "+" falls through and
                 ' returns Nothing.
                 Case "+"
                     If TxtEqutn.SelectionStart <> 0 And TxtEqutn.SelectionStart <> 0 Then
-                        TxtEqutn.Select(TxtEqutn.SelectionStart - 1, TxtEqutn.SelectionStart)
+                        TxtEqutn.Select(TxtEqutn.SelectionStart - 1, 1)
                         If TxtEqutn.SelectedText = "+" Or TxtEqutn.SelectedText = "-" Or IsNumeric(TxtEqutn.SelectedText) Then
-                            TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                            TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                             Return Nothing
                         Else
-                            TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                            TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                             Return c
                         End If
                     End If
@@ -45,24 +45,24 @@ Partial Public Class Form1
                     ' A leading "-" is always accepted, so a negative first coefficient can be
                     ' typed.
                     If TxtEqutn.SelectionStart = 0 Then Return c
-                    TxtEqutn.Select(TxtEqutn.SelectionStart - 1, TxtEqutn.SelectionStart)
+                    TxtEqutn.Select(TxtEqutn.SelectionStart - 1, 1)
                     If TxtEqutn.SelectedText = "+" Or TxtEqutn.SelectedText = "-" Or IsNumeric(TxtEqutn.SelectedText) Then
-                        TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                        TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                         Return Nothing
                     Else
-                        TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                        TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                         Return c
                     End If
                 ' At the start of the text "0" falls through and returns Nothing, so a number
                 ' cannot begin with zero.
                 Case "0"
                     If TxtEqutn.SelectionStart <> 0 Then
-                        TxtEqutn.Select(TxtEqutn.SelectionStart - 1, TxtEqutn.SelectionStart)
+                        TxtEqutn.Select(TxtEqutn.SelectionStart - 1, 1)
                         If Not IsNumeric(TxtEqutn.SelectedText) Then
-                            TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                            TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                             Return Nothing
                         Else
-                            TxtEqutn.Select(TxtEqutn.TextLength, 1)
+                            TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
                             Return "0"
                         End If
                     End If

@@ -184,13 +184,15 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' The text must contain "."; otherwise Substring gets -1, throws, and the function returns
-    ''' Nothing. Example "53.13" gives {53, 0.13}.
+    ''' The text must contain a decimal separator; otherwise Substring gets -1, throws, and the
+    ''' function returns Nothing. Example "53.13" gives {53, 0.13}.
     ''' </summary>
     Private Function sperate_integer(ByVal num As String) As Array  'sperate ane number into integer and decimal parts
         Try
             Dim v As Double
             Dim arr(1) As Double
+            ' CStr writes the culture's decimal separator, and Val reads only ".".
+            num = num.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")
             v = Val(num.Substring(0, num.IndexOf(".")))
             arr(0) = v
             num = num.Remove(0, num.IndexOf("."))

@@ -33,8 +33,8 @@ Public Class Graphing
         If sign > 0 And a > 0 And prd > 0 And Vx > 0 Then
 
 
-            P1.Location = New Point(360, 196)
-            P2.Location = New Point(459, 196)
+            P1.Location = New Point(459, 196)
+            P2.Location = New Point(360, 196)
             V.Location = New Point(411, 275)
             ' show_all must run after the Location changes so the markers appear at their new
             ' spots.
@@ -59,8 +59,8 @@ Public Class Graphing
             'case 4
         ElseIf sign > 0 And a < 0 And prd > 0 And Vx > 0 Then
 
-            P1.Location = New Point(350, 196)
-            P2.Location = New Point(457, 196)
+            P1.Location = New Point(457, 196)
+            P2.Location = New Point(350, 196)
             V.Location = New Point(400, 106)
             show_all()
             PB.Image = My.Resources.Case4

@@ -72,6 +72,7 @@ Public Class Lattice
             End If
             'clear the drawing
             Pnt = New System.Drawing.PointF(0) {}
+            Is_Complex = False
 
             ' Setting x and y labels
             Install_X(Math.Abs(XMax), 9)
@@ -121,6 +122,7 @@ Public Class Lattice
 
         ' clear the drawing
         Pnt = New System.Drawing.PointF(0) {}
+        Is_Complex = False
 
 
         Try
@@ -261,7 +263,7 @@ Public Class Lattice
                     ' label steps left or right. For example, value_Rnd = 4 and a negative root
                     ' give x = 272 - 110 = 162.
                     BtnR1.Location = New Point(CInt(272 + ((R1 * value_Rnd * 27.5) / Math.Abs(R1))), 200 - 3)
-                    BtnR2.Location = New Point(272, CInt(200 - ((R2 * value_Rnd2 * 20) / Math.Abs(R2))))
+                    BtnR2.Location = New Point(272, CInt(200 - 3 - ((R2 * value_Rnd2 * 20) / Math.Abs(R2))))
                     BtnR1.Visible = True
                     ' With c = 0 the intercept coincides with the root, so only one marker is
                     ' shown.
@@ -557,6 +559,7 @@ Public Class Lattice
             ' Catch.
             g.DrawLines(p, Pnt)
             g.Flush()
+            p.Dispose() : g.Dispose()
 
             ' Drawing Arc if its complex
             If Is_Complex Then
@@ -567,6 +570,7 @@ Public Class Lattice
                 ' counterclockwise on screen, from the positive x-axis toward the plotted point.
                 g2.DrawArc(p, 247, 172, 56, 56, 0, -1 * angle)
                 g2.Flush()
+                p.Dispose() : g2.Dispose()
             End If
         Catch : End Try
     End Sub

@@ -18,13 +18,6 @@ Public Class Table
                 MessageBox.Show("The table content are too many, Try with less numbers", "Memory Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            If table_length.ToString.Contains(".") Then
-                ' Keeps only the whole part of the length, e.g. 9.5 becomes 9; the means divide by
-                ' this count.
-                num_terms = Val(table_length.ToString.Remove(table_length.ToString.IndexOf(".")))
-            Else
-                num_terms = Val(table_length)
-            End If
             ' Cleared so a second OK click does not add onto the previous sum.
             sigmafx = Nothing
             Dim dtable As New DataTable
@@ -71,6 +64,8 @@ Public Class Table
                     dtable.Rows.Add(rows(table_length))
                 End While
             End If
+            ' The means divide by the rows made.
+            num_terms = dtable.Rows.Count
             ' Arithmetic series sum n/2 * (2 * first + step * (n - 1)); the 9-row example gives
             ' 4.5 * (2 + 4) = 27.
             sigmax = ((dtable.Rows.Count / 2) * ((2 * strt_backup) + stp * (dtable.Rows.Count - 1)))

@@ -50,7 +50,7 @@ Public Class GraphTests
             f.Button2.PerformClick()
             Assert.Equal("(2 , 0)", l.ToolTip1.GetToolTip(l.BtnR1))
             Assert.Equal("(0 , -4)", l.ToolTip1.GetToolTip(l.BtnR2))
-            Assert.True(Near(l, l.BtnR1.Left + 3, 200) AndAlso Near(l, 275, l.BtnR2.Top))
+            Assert.True(Near(l, l.BtnR1.Left + 3, 200) AndAlso Near(l, 275, l.BtnR2.Top + 3))
             f.TxtEqutn.Text = "-6"
             f.Button2.PerformClick()
             Assert.True(Near(l, 0, l.BtnV.Top + 3) AndAlso Near(l, 550, l.BtnV.Top + 3))

@@ -6,7 +6,7 @@ Public Class SketchTests
             Dim g = f.Graphing1
             f.TxtEqutn.Text = "X²-5X+6"
             f.Button2.PerformClick()
-            Assert.Equal(New Point(360, 196), g.P1.Location)
+            Assert.Equal(New Point(459, 196), g.P1.Location)
             Assert.Equal(New Point(411, 275), g.V.Location)
             Assert.True(g.P1.Visible AndAlso g.P2.Visible AndAlso g.V.Visible)
             Assert.Equal({"(3,0)", "(2,0)", "(2.5,-0.25)"}, {g.ToolTip1.GetToolTip(g.P1), g.ToolTip1.GetToolTip(g.P2), g.ToolTip1.GetToolTip(g.V)})
@@ -24,6 +24,9 @@ Public Class SketchTests
             Dim g = f.Graphing1
             Assert.Equal("Increase ; x ϵ ]-∞,-1.5[" & vbNewLine & "Decrease ; x ϵ ]-1.5,∞[", g.Draw_Quad(-1, -3, -2))
             Assert.Equal(New Point(135, 132), g.V.Location)
+            g.Draw_Quad(-1, 5, -6)
+            Assert.True(g.P1.Left > g.P2.Left)
+            Assert.Equal({"(3,0)", "(2,0)"}, {g.ToolTip1.GetToolTip(g.P1), g.ToolTip1.GetToolTip(g.P2)})
             Assert.Equal("Decrease ; x ϵ ]-∞,1[" & vbNewLine & "Increase ; x ϵ ]1,∞[", g.Draw_Quad(1, -2, 1))
             Assert.False(g.P1.Visible)
             Assert.Equal(New Point(271, 277), (g.Draw_SemiQuad(1, -4), g.V.Location).Item2)

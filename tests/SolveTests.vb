@@ -23,7 +23,7 @@ Public Class SolveTests
     Sub Each_form_gets_its_own_solution()
         Using f = ShowForm1()
             Solve(f, "5")
-            Assert.Equal({"+ve ; x ϵ R", "{5}", "(0,5)", "ƒ is odd", "0", "Constant in R"}, {f.bigger.Text, f.Range.Text, f.sym.Text, f.even_odd.Text, f.derivative.Text, f.mono.Text})
+            Assert.Equal({"+ve ; x ϵ R", "{5}", "(0,5)", "ƒ is even", "0", "Constant in R"}, {f.bigger.Text, f.Range.Text, f.sym.Text, f.even_odd.Text, f.derivative.Text, f.mono.Text})
             Solve(f, "0")
             Assert.Equal({"= 0 ; x ϵ R", "{0}", "ƒ is even and odd"}, {f.equal.Text, f.Range.Text, f.even_odd.Text})
             Solve(f, "-2X")

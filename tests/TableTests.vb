@@ -45,12 +45,15 @@ Public Class TableTests
                    Fill("1", "5", "-1", Reply(DialogResult.OK))(w)
                    Fill("5", "1", "-1")(w)
                    captions.Add(t.NumRws.Text & " " & t.sumfx.Text)
+                   Fill("1001", "1001.4", "0.1")(w)
+                   captions.Add(t.NumRws.Text & " " & t.meanx.Text)
                    Fill("a", "1", "1", Reply(DialogResult.OK))(w)
                    t.Cancel_Button.PerformClick()
                End Sub)
         Assert.Equal("False", captions(0))
         Assert.Equal("Null value", captions(1))
         Assert.Equal("5 55", captions(2))
+        Assert.Equal("5 1001.2", captions(3))
         Assert.Equal({"Memory Error", "Math error", "Error"}, Seen)
     End Sub
 End Class

@@ -37,6 +37,12 @@ Public Class WriteTests
             Dim copy = f.CopyToolStripMenuItem.Bounds
             ClickAt(f.EqtnMenuStrip1, New Point(copy.X + copy.Width \ 2, copy.Y + copy.Height \ 2), 1)
             Assert.Equal("x²-3x+2", Clipboard.GetText())
+            f.TxtEqutn.Text = "X²+2"
+            f.TxtEqutn.Select(3, 0)
+            For Each b In {f.Num3, f.NumX, f.NumPlus}
+                b.PerformClick()
+            Next
+            Assert.Equal("X²+3X+2", f.TxtEqutn.Text)
             f.TxtEqutn.Text &= "12345678901234"
             f.Num5.PerformClick()
             Assert.Equal(21, f.TxtEqutn.TextLength)
