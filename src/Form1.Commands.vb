@@ -104,12 +104,12 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumX2.Click
+    Private Sub NumX2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumX2.Click
         TxtEqutn.SelectedText = check_Input("X")
         TxtEqutn.Focus()
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumX.Click
+    Private Sub NumX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumX.Click
         TxtEqutn.SelectedText = check_Input("x")
         TxtEqutn.Focus()
     End Sub
@@ -118,7 +118,7 @@ Partial Public Class Form1
         TxtEqutn.Clear()
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumDel.Click
+    Private Sub NumDel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumDel.Click
         Try
             ' On empty text, Remove throws and the Catch ignores it, so the delete key does
             ' nothing.
@@ -354,7 +354,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prnt.Click
+    Private Sub Prnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prnt.Click
         Try
             ' With no installed printer the preview is never opened.
             If PrinterSettings.InstalledPrinters.Count > 0 Then
@@ -380,7 +380,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 #Region ":: Table Display"
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mk_Tbl.Click
+    Private Sub Mk_Tbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mk_Tbl.Click
         ' Quote characters are removed from the shown expression before it is passed to Table.
         Table.ShowDialog(At, Bt, Ct, LblShw.Text.Replace(Chr(34), ""))
     End Sub
@@ -402,7 +402,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 #Region ":: HELP"
-    Private Sub Button17_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Help.Click
+    Private Sub Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Help.Click
         HelpDialog.ShowDialog()
     End Sub
 #End Region

@@ -280,7 +280,7 @@ Partial Public Class Form1
         Label14.Text = Nothing
     End Sub
 
-    Private Sub cmplxrt2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplxrt2.Click, cmplxrt1.Click
+    Private Sub cmplxrt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplxrt2.Click, cmplxrt1.Click
         TabControl1.SelectTab(2)
         ' Spaces are removed so a shown root such as "3 + 4i" reaches the parser as "3+4i".
         TxtCmplx.Text = sender.text.replace(" ", vbNullString)
@@ -336,7 +336,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Handles all three sliders, so moving any one redraws from all three values.
     ''' </summary>
-    Private Sub TrkBr_a_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrkBr_c.ValueChanged, TrkBr_b.ValueChanged, TrkBr_a.ValueChanged
+    Private Sub TrkBr_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrkBr_c.ValueChanged, TrkBr_b.ValueChanged, TrkBr_a.ValueChanged
         Dim a As Double = TrkBr_a.Value
         Dim b As Double = TrkBr_b.Value
         Dim c As Double = TrkBr_c.Value

@@ -322,7 +322,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Txteqtn_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtEqutn.KeyPress
+    Private Sub TxtEqutn_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtEqutn.KeyPress
         Dim c As Char = e.KeyChar
 
         ' With Caps Lock on, the x key would arrive as "X", which this filter turns into X². All
@@ -459,7 +459,7 @@ Partial Public Class Form1
         Try
             ' A backspace takes the accepting path, which clears Err.Text unless Caps Lock is on.
             ' The event args are never passed to the box, so its text does not change.
-            Txteqtn_KeyPress(sender, New KeyPressEventArgs(ChrW(8)))
+            TxtEqutn_KeyPress(sender, New KeyPressEventArgs(ChrW(8)))
         Catch ex As Exception
         End Try
     End Sub

@@ -841,7 +841,7 @@ Public Class Lattice
 
 #Region "Printing & saving"
 
-    Private Sub SaveImageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         Try
             If SFD.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' for file to save it as please in .jpg , .jpeg , .jpe , .jif , .jfif , .jfi
@@ -865,7 +865,7 @@ Public Class Lattice
         End Try
     End Sub
 
-    Private Sub CopyToClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
+    Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         Try
             FrmImage.m_PrintBitmap = FrmImage.GetFormImage(Me, False)
             My.Computer.Clipboard.SetImage(FrmImage.m_PrintBitmap)

@@ -111,7 +111,7 @@ Public Class Table
         End Try
     End Sub
 
-    Private Sub TxtStrt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtStrt.KeyPress, TxtStp.KeyPress, TxtLst.KeyPress
+    Private Sub Txt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtStrt.KeyPress, TxtStp.KeyPress, TxtLst.KeyPress
         If Not IsNumeric(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "." And Not e.KeyChar = "-" Then
             e.KeyChar = Chr(0)
         End If
@@ -133,7 +133,7 @@ Public Class Table
         Me.Close()
     End Sub
 
-    Private Sub TxtStp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtStp.TextChanged, TxtStrt.TextChanged, TxtLst.TextChanged
+    Private Sub Txt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtStp.TextChanged, TxtStrt.TextChanged, TxtLst.TextChanged
         If Me.TxtLst.Text = Nothing Or Me.TxtStp.Text = Nothing Or Me.TxtStrt.Text = Nothing Then
             Me.OK_Button.Enabled = False
         Else

@@ -58,7 +58,7 @@ Public Class ComplexTests
         Using f = ShowForm1()
             f.TxtEqutn.Text = "X²+2X+5"
             f.Button2.PerformClick()
-            Invoke(f, "cmplxrt2_Click", f.cmplxrt1, EventArgs.Empty)
+            Invoke(f, "cmplxrt_Click", f.cmplxrt1, EventArgs.Empty)
             Assert.Equal(2, f.TabControl1.SelectedIndex)
             Assert.Equal({"-1+2i", "2.236068", "116°33'54.184"""}, {f.TxtCmplx.Text, f.Abs_z.Text, f.Theta.Text})
         End Using
