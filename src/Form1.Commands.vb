@@ -114,7 +114,7 @@ Partial Public Class Form1
         TxtEqutn.Focus()
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label4.Click
+    Private Sub NumClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumClear.Click
         TxtEqutn.Clear()
     End Sub
 

@@ -428,7 +428,7 @@ Partial Public Class Form1
             TxtEqutn.Text = TxtEqutn.Text.Remove(0, 1)
         End If
         TxtEqutn.Text = TxtEqutn.Text.Replace("+-", "-")
-        Button2.PerformClick()
+        Untie.PerformClick()
     End Sub
 
     Private Sub Feedback_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Feedback.MouseEnter

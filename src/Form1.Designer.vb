@@ -8,7 +8,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.Untie = New System.Windows.Forms.Button
         Me.TxtEqutn = New System.Windows.Forms.TextBox
         Me.EqtnMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -26,7 +26,7 @@ Partial Class Form1
         Me.NumMinus = New System.Windows.Forms.Button
         Me.NumX = New System.Windows.Forms.Button
         Me.NumX2 = New System.Windows.Forms.Button
-        Me.Label4 = New System.Windows.Forms.Label
+        Me.NumClear = New System.Windows.Forms.Label
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Prnt = New System.Windows.Forms.Button
         Me.Mk_Tbl = New System.Windows.Forms.Button
@@ -141,20 +141,20 @@ Partial Class Form1
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'Button2
+        'Untie
         '
-        Me.Button2.BackColor = System.Drawing.Color.Gray
-        Me.Button2.FlatAppearance.BorderColor = System.Drawing.Color.White
-        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button2.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(206, 52)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(84, 37)
-        Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Untie"
-        Me.ToolTip1.SetToolTip(Me.Button2, "Solve equation")
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.Untie.BackColor = System.Drawing.Color.Gray
+        Me.Untie.FlatAppearance.BorderColor = System.Drawing.Color.White
+        Me.Untie.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Untie.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Untie.ForeColor = System.Drawing.Color.White
+        Me.Untie.Location = New System.Drawing.Point(206, 52)
+        Me.Untie.Name = "Untie"
+        Me.Untie.Size = New System.Drawing.Size(84, 37)
+        Me.Untie.TabIndex = 2
+        Me.Untie.Text = "Untie"
+        Me.ToolTip1.SetToolTip(Me.Untie, "Solve equation")
+        Me.Untie.UseVisualStyleBackColor = False
         '
         'TxtEqutn
         '
@@ -411,17 +411,17 @@ Partial Class Form1
         Me.ToolTip1.SetToolTip(Me.NumX2, "Type x²")
         Me.NumX2.UseVisualStyleBackColor = False
         '
-        'Label4
+        'NumClear
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.ForeColor = System.Drawing.Color.Snow
-        Me.Label4.Location = New System.Drawing.Point(404, 25)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(21, 19)
-        Me.Label4.TabIndex = 27
-        Me.Label4.Text = "C"
-        Me.ToolTip1.SetToolTip(Me.Label4, "Clear")
+        Me.NumClear.AutoSize = True
+        Me.NumClear.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NumClear.ForeColor = System.Drawing.Color.Snow
+        Me.NumClear.Location = New System.Drawing.Point(404, 25)
+        Me.NumClear.Name = "NumClear"
+        Me.NumClear.Size = New System.Drawing.Size(21, 19)
+        Me.NumClear.TabIndex = 27
+        Me.NumClear.Text = "C"
+        Me.ToolTip1.SetToolTip(Me.NumClear, "Clear")
         '
         'ToolTip1
         '
@@ -1458,7 +1458,7 @@ Partial Class Form1
         '
         'Form1
         '
-        Me.AcceptButton = Me.Button2
+        Me.AcceptButton = Me.Untie
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
@@ -1467,7 +1467,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(1234, 693)
         Me.Controls.Add(Me.Feedback)
         Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Untie)
         Me.Controls.Add(Me.NumX)
         Me.Controls.Add(Me.TxtEqutn)
         Me.Controls.Add(Me.NumMinus)
@@ -1484,7 +1484,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Help)
         Me.Controls.Add(Me.Num8)
         Me.Controls.Add(Me.Mk_Tbl)
-        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.NumClear)
         Me.Controls.Add(Me.Num4)
         Me.Controls.Add(Me.Num7)
         Me.Controls.Add(Me.Prnt)
@@ -1530,7 +1530,7 @@ Partial Class Form1
 
     End Sub
 
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Untie As System.Windows.Forms.Button
     Friend WithEvents TxtEqutn As System.Windows.Forms.TextBox
     Friend WithEvents Num1 As System.Windows.Forms.Button
     Friend WithEvents Num2 As System.Windows.Forms.Button
@@ -1546,7 +1546,7 @@ Partial Class Form1
     Friend WithEvents NumMinus As System.Windows.Forms.Button
     Friend WithEvents NumX As System.Windows.Forms.Button
     Friend WithEvents NumX2 As System.Windows.Forms.Button
-    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents NumClear As System.Windows.Forms.Label
     Friend WithEvents NumDel As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents bigger As System.Windows.Forms.Label

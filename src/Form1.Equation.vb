@@ -3,7 +3,7 @@ Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Untie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Untie.Click
         Dim x As String = TxtEqutn.Text
         Dim term As String
         Try

@@ -57,7 +57,7 @@ Public Class ComplexTests
     Sub A_complex_root_is_plotted_when_clicked()
         Using f = ShowForm1()
             f.TxtEqutn.Text = "X²+2X+5"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Invoke(f, "cmplxrt_Click", f.cmplxrt1, EventArgs.Empty)
             Assert.Equal(2, f.TabControl1.SelectedIndex)
             Assert.Equal({"-1+2i", "2.236068", "116°33'54.184"""}, {f.TxtCmplx.Text, f.Abs_z.Text, f.Theta.Text})

@@ -19,7 +19,7 @@ Public Class GraphTests
     Sub The_curve_passes_through_its_root_and_vertex_markers()
         Using f = ShowForm1()
             f.TxtEqutn.Text = "X²-3X+2"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Dim l = f.Lattice1
             Assert.Equal("(2 , 0)", l.ToolTip1.GetToolTip(l.BtnR1))
             Assert.Equal("(1 , 0)", l.ToolTip1.GetToolTip(l.BtnR2))
@@ -36,7 +36,7 @@ Public Class GraphTests
             Assert.EndsWith(" , -0.25", l.ToolTip1.GetToolTip(l))
             ' Close roots above 100 get a scale of their own: the highest point on y label 9.
             f.TxtEqutn.Text = "X²-203X+10302"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Assert.InRange(l.Pnt.Min(Function(p) p.Y), 18, 22)
             Assert.True(Near(l, l.BtnV.Left + 3, l.BtnV.Top + 3))
         End Using
@@ -47,16 +47,16 @@ Public Class GraphTests
         Using f = ShowForm1()
             Dim l = f.Lattice1
             f.TxtEqutn.Text = "2X-4"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Assert.Equal("(2 , 0)", l.ToolTip1.GetToolTip(l.BtnR1))
             Assert.Equal("(0 , -4)", l.ToolTip1.GetToolTip(l.BtnR2))
             Assert.True(Near(l, l.BtnR1.Left + 3, 200) AndAlso Near(l, 275, l.BtnR2.Top + 3))
             f.TxtEqutn.Text = "-6"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Assert.True(Near(l, 0, l.BtnV.Top + 3) AndAlso Near(l, 550, l.BtnV.Top + 3))
             Assert.True(l.BtnV.Top + 3 > 200)
             f.TxtEqutn.Text = "X²+2X+5"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Assert.Equal("(-1 , 4)", l.ToolTip1.GetToolTip(l.BtnV))
             Assert.True(Near(l, l.BtnV.Left + 3, l.BtnV.Top + 3))
             Assert.False(l.BtnR1.Visible)
@@ -70,16 +70,16 @@ Public Class GraphTests
             f.Shw_Co_lbl_Chk.Checked = False
             f.Shw_Root_Chk.Checked = False
             f.TxtEqutn.Text = "X²-4"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Assert.False(l.Panel2.Visible)
             Assert.False(l.BtnR1.Visible)
             f.Max_Co_Chk.Checked = True
             f.X_Max.Text = "0"
             f.Y_Max.Text = "16"
-            Dim captions = Answer(Sub() f.Button2.PerformClick(), Reply(DialogResult.OK))
+            Dim captions = Answer(Sub() f.Untie.PerformClick(), Reply(DialogResult.OK))
             Assert.Equal({"Equation Untie"}, captions)
             f.X_Max.Text = "4"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Assert.Equal("4", l.XP9.Text)
             Assert.Equal("16", l.YP9.Text)
             Assert.True(Near(l, 522, 65))
@@ -90,7 +90,7 @@ Public Class GraphTests
     Sub Saved_and_copied_images_hold_the_curve()
         Using f = ShowForm1()
             f.TxtEqutn.Text = "X²-6"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             f.TabControl1.SelectTab(1)
             f.TabControl1.SelectTab(0)
             Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "EUgraph.jpg")

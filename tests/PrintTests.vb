@@ -13,7 +13,7 @@ Public Class PrintTests
     Sub The_page_holds_the_solution_and_the_chosen_picture_and_prints_to_PDF()
         Using f = ShowForm1()
             f.TxtEqutn.Text = "X²-6"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Dim frm = Equation_Untie.My.MyProject.Forms.PrntFrm
             Dim img = Page(f, DialogResult.OK)
             Assert.Equal({"""x²-6""", "= 0 ; x ϵ {-2.45,2.45}", "2x"}, {frm.LblShw.Text, frm.equal.Text, frm.derivative.Text})

@@ -5,7 +5,7 @@ Public Class SketchTests
             f.TabControl1.SelectTab(1)
             Dim g = f.Graphing1
             f.TxtEqutn.Text = "X²-5X+6"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Assert.Equal(New Point(459, 196), g.P1.Location)
             Assert.Equal(New Point(411, 275), g.V.Location)
             Assert.True(g.P1.Visible AndAlso g.P2.Visible AndAlso g.V.Visible)

@@ -1,7 +1,7 @@
 Public Class SolveTests
     Private Shared Function Solve(ByVal f As Equation_Untie.Form1, ByVal equation As String) As Equation_Untie.Form1
         f.TxtEqutn.Text = equation
-        f.Button2.PerformClick()
+        f.Untie.PerformClick()
         Return f
     End Function
 
@@ -9,7 +9,7 @@ Public Class SolveTests
     Sub Untie_solves_a_quadratic_with_two_roots()
         Using f = ShowForm1()
             Press(f.TxtEqutn, "X-3x+2")
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Assert.Equal("= 0 ; x ϵ {1,2}", f.equal.Text)
             Assert.Equal("-ve ; x ϵ ]1,2[", f.smaller.Text)
             Assert.Equal("[-0.25,∞[", f.Range.Text)

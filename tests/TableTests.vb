@@ -13,7 +13,7 @@ Public Class TableTests
     Sub Make_Table_lists_x_and_fx_with_count_sums_and_means()
         Using f = ShowForm1()
             f.TxtEqutn.Text = "X²-3X+2"
-            f.Button2.PerformClick()
+            f.Untie.PerformClick()
             Dim t As Equation_Untie.Table = Nothing
             Dim caption As String = Nothing
             Answer(Sub() f.Mk_Tbl.PerformClick(), Sub(w)

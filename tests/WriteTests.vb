@@ -46,7 +46,7 @@ Public Class WriteTests
             f.TxtEqutn.Text &= "12345678901234"
             f.Num5.PerformClick()
             Assert.Equal(21, f.TxtEqutn.TextLength)
-            Invoke(f, "Label4_Click", f.Label4, EventArgs.Empty)
+            Invoke(f, "NumClear_Click", f.NumClear, EventArgs.Empty)
             Assert.Equal("", f.TxtEqutn.Text)
             Assert.False(f.CopyToolStripMenuItem.Enabled)
         End Using
