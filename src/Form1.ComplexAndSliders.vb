@@ -174,9 +174,9 @@ Partial Public Class Form1
                 Return CInt(angle) & "°"
             End If
 
-            Dim int As Integer = sperate_integer(CStr(angle)).GetValue(0)
-            Dim min As Integer = sperate_integer(CStr(sperate_integer(CStr(angle)).GetValue(1) * 60)).GetValue(0)
-            Dim second As Double = sperate_integer(CStr(sperate_integer(CStr(angle)).GetValue(1) * 60)).GetValue(1) * 60
+            Dim int As Integer = separate_integer(CStr(angle)).GetValue(0)
+            Dim min As Integer = separate_integer(CStr(separate_integer(CStr(angle)).GetValue(1) * 60)).GetValue(0)
+            Dim second As Double = separate_integer(CStr(separate_integer(CStr(angle)).GetValue(1) * 60)).GetValue(1) * 60
             Return int & "°" & min & "'" & second.ToString("0.###") & """"
 
         Catch ex As Exception
@@ -187,7 +187,7 @@ Partial Public Class Form1
     ''' The text must contain a decimal separator; otherwise Substring gets -1, throws, and the
     ''' function returns Nothing. Example "53.13" gives {53, 0.13}.
     ''' </summary>
-    Private Function sperate_integer(ByVal num As String) As Array  'sperate ane number into integer and decimal parts
+    Private Function separate_integer(ByVal num As String) As Array  ' separates a number into its integer and decimal parts
         Try
             Dim v As Double
             Dim arr(1) As Double

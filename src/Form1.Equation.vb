@@ -25,7 +25,7 @@ Partial Public Class Form1
             End If
 
             If Not TxtEqutn.Text.Contains(X2) And Not TxtEqutn.Text.Contains("X") And IsNumeric(TxtEqutn.Text) Then
-                monotony = Graphing1.Draw_Consant(Val(TxtEqutn.Text))
+                monotony = Graphing1.Draw_Constant(Val(TxtEqutn.Text))
                 Err.Text = Nothing : Solve_Constant(Val(TxtEqutn.Text))
                 LblShw.Text = """" & TxtEqutn.Text & """" : At = Nothing : Bt = Nothing : Ct = Val(TxtEqutn.Text)
                 If Not Max_Co Then
@@ -108,15 +108,15 @@ Partial Public Class Form1
                     Select Case b ^ 2 - 4 * At * Ct
                         Case Is < 0.0#
                             Lattice1.Graph(At, Bt, Ct, Lattice.Func_type.quad_Cmplx)
-                            Dim image_r As Double
                             Dim real_r As Double
-                            ' For X²+2X+5 the discriminant is -16, image_r is -1 and real_r is 2,
+                            Dim imag_r As Double
+                            ' For X²+2X+5 the discriminant is -16, real_r is -1 and imag_r is 2,
                             ' shown as "-1+2 i" and "-1-2 i".
-                            image_r = -Bt / (2 * At)
-                            real_r = Sqrt(4 * At * Ct - (Bt ^ 2))
-                            real_r = real_r / (2 * At)
-                            cmplxrt1.Text = image_r.ToString("0.#########") + "+" + real_r.ToString("0.#####") + " i"
-                            cmplxrt2.Text = image_r.ToString("0.#########") + "-" + real_r.ToString("0.#####") + " i"
+                            real_r = -Bt / (2 * At)
+                            imag_r = Sqrt(4 * At * Ct - (Bt ^ 2))
+                            imag_r = imag_r / (2 * At)
+                            cmplxrt1.Text = real_r.ToString("0.#########") + "+" + imag_r.ToString("0.#####") + " i"
+                            cmplxrt2.Text = real_r.ToString("0.#########") + "-" + imag_r.ToString("0.#####") + " i"
 
                         Case Is = 0.0#
                             Lattice1.Graph(At, Bt, Ct, Lattice.Func_type.Quad_1R)
@@ -130,13 +130,13 @@ Partial Public Class Form1
                     End Select
                 Else
                     If b ^ 2 - 4 * At * Ct < 0.0# Then
-                        Dim image_r As Double
                         Dim real_r As Double
-                        image_r = -Bt / (2 * At)
-                        real_r = Sqrt(4 * At * Ct - (Bt ^ 2))
-                        real_r = real_r / (2 * At)
-                        cmplxrt1.Text = image_r.ToString("0.#########") + "+" + real_r.ToString("0.#####") + " i"
-                        cmplxrt2.Text = image_r.ToString("0.#########") + "-" + real_r.ToString("0.#####") + " i"
+                        Dim imag_r As Double
+                        real_r = -Bt / (2 * At)
+                        imag_r = Sqrt(4 * At * Ct - (Bt ^ 2))
+                        imag_r = imag_r / (2 * At)
+                        cmplxrt1.Text = real_r.ToString("0.#########") + "+" + imag_r.ToString("0.#####") + " i"
+                        cmplxrt2.Text = real_r.ToString("0.#########") + "-" + imag_r.ToString("0.#####") + " i"
                     Else
                         cmplxrt1.Text = Nothing
                         cmplxrt2.Text = Nothing
@@ -149,9 +149,9 @@ Partial Public Class Form1
                 Dim vertexY As Double = (At * vertexX ^ 2) + (Bt * vertexX) + Ct
                 Range.Text = Get_Quad_Rng(a, vertexY)
 
-                Dim symetry As Double
-                symetry = (-b) / (2 * a)
-                If symetry = 0 Then sym.Text = "Y-axis" Else sym.Text = Nothing
+                Dim symmetry As Double
+                symmetry = (-b) / (2 * a)
+                If symmetry = 0 Then sym.Text = "Y-axis" Else sym.Text = Nothing
                 even_odd.Text = "ƒ is neither even nor odd" : Dim sign As String : sign = Nothing
                 If Bt > 0.0# Then sign = "+"
                 ' A negative Bt already prints its own minus, so "+" is added only when Bt is
@@ -225,14 +225,14 @@ Partial Public Class Form1
                     Select Case -Ct / a
                         Case Is < 0.0#
                             Lattice1.Graph(At, 0, Ct, Lattice.Func_type.quad_Cmplx)
-                            Dim real_r As Double
+                            Dim imag_r As Double
                             ' For X²+4, Sqrt(16)/2 gives 2, shown as "2 i" and "-2 i".
-                            real_r = Sqrt(4 * At * Ct)
-                            real_r = real_r / (2 * At)
-                            cmplxrt1.Text = real_r.ToString("0.#####") + " i"
+                            imag_r = Sqrt(4 * At * Ct)
+                            imag_r = imag_r / (2 * At)
+                            cmplxrt1.Text = imag_r.ToString("0.#####") + " i"
                             ' The multiplication converts the formatted string back to a number,
                             ' and that number is then joined to " i".
-                            cmplxrt2.Text = (-1 * real_r.ToString("0.#####")) & " i"
+                            cmplxrt2.Text = (-1 * imag_r.ToString("0.#####")) & " i"
 
                         Case Is > 0.0#
                             Lattice1.Graph(At, 0, Ct, Lattice.Func_type.Quad_2R)
@@ -243,11 +243,11 @@ Partial Public Class Form1
                 Else
                     Lattice1.Graph(At, Bt, Ct, Val(X_Max.Text), Val(Y_Max.Text))
                     If -Ct / a < 0.0# Then
-                        Dim real_r As Double
-                        real_r = Sqrt(4 * At * Ct)
-                        real_r = real_r / (2 * At)
-                        cmplxrt1.Text = real_r.ToString("0.#####") + " i"
-                        cmplxrt2.Text = (-1 * real_r.ToString("0.#####")) & " i"
+                        Dim imag_r As Double
+                        imag_r = Sqrt(4 * At * Ct)
+                        imag_r = imag_r / (2 * At)
+                        cmplxrt1.Text = imag_r.ToString("0.#####") + " i"
+                        cmplxrt2.Text = (-1 * imag_r.ToString("0.#####")) & " i"
                     Else
                         cmplxrt1.Text = Nothing
                         cmplxrt2.Text = Nothing
@@ -258,8 +258,8 @@ Partial Public Class Form1
                 Dim vertexY As Double = (At * vertexX ^ 2) + (Bt * vertexX) + Ct
                 Range.Text = Get_Quad_Rng(a, vertexY)
 
-                Dim symetry As Double
-                symetry = (-b) / (2 * a)
+                Dim symmetry As Double
+                symmetry = (-b) / (2 * a)
                 sym.Text = "Y-axis" : even_odd.Text = "ƒ is even"
                 derivative.Text = (2 * At).ToString() + "x" : Exit Sub
             End If
@@ -284,8 +284,8 @@ Partial Public Class Form1
                 Dim vertexY As Double = (At * vertexX ^ 2) + (Bt * vertexX) + Ct
                 Range.Text = Get_Quad_Rng(a, vertexY)
 
-                Dim symetry As Double
-                symetry = (-b) / (2 * a)
+                Dim symmetry As Double
+                symmetry = (-b) / (2 * a)
                 sym.Text = "Y-axis" : cmplxrt1.Text = Nothing : cmplxrt2.Text = Nothing : even_odd.Text = "ƒ is even"
                 Dim sign As String : sign = Nothing
                 If Bt > 0.0# Then sign = "+"
@@ -309,7 +309,7 @@ Partial Public Class Form1
                 Else
                     Lattice1.Graph(At, Bt, Ct, Val(X_Max.Text), Val(Y_Max.Text))
                 End If
-                Range.Text = "R" : Dim symetry As Double : symetry = (-b) / (2 * a)
+                Range.Text = "R" : Dim symmetry As Double : symmetry = (-b) / (2 * a)
                 sym.Text = "(0,0)" : cmplxrt1.Text = Nothing : cmplxrt2.Text = Nothing : even_odd.Text = "ƒ is odd"
                 derivative.Text = Bt.ToString() : Exit Sub
             End If

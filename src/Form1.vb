@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' against this constant must use that same character.
     ''' </summary>
     Private Const X2 As String = "X²"
-#Region "Varriables"
+#Region "Variables"
     Dim cd As Integer
     ''' <summary>
     ''' vbBack is the backspace character, code 8. Making it Public lets other classes compare typed
@@ -33,7 +33,7 @@ Partial Public Class Form1
         InitializeComponent()
     End Sub
 
-#Region "WinForm Genorated Code"
+#Region "WinForm Generated Code"
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -6,7 +6,7 @@ Imports System.Math
 ''' </summary>
 Public Class Graphing
     'Variables for our Calculations
-    Private prd, sign, Vx, Vy, R1, R2, Y1, Y2 As Double
+    Private prd, disc, Vx, Vy, R1, R2, Y1, Y2 As Double
     ''' <summary>
     ''' Holds the monotonicity text. When no branch matches in a Draw_ function, it keeps the text
     ''' from the previous call.
@@ -14,23 +14,23 @@ Public Class Graphing
     Private mono As String
 
     ''' <summary>
-    ''' a must not be zero. For a = 1, b = -5, c = 6: sign = 1, R1 = 3, R2 = 2, prd = 6, Vx = 2.5
+    ''' a must not be zero. For a = 1, b = -5, c = 6: disc = 1, R1 = 3, R2 = 2, prd = 6, Vx = 2.5
     ''' and Vy = -0.25, which matches Case1.
     ''' </summary>
     Function Draw_Quad(ByVal a As Double, ByVal b As Double, ByVal c As Double) As String
-        'Calculate Decriminator, Prod of Roots, R1, R2 
-        sign = b ^ 2 - 4 * a * c
-        ' When sign < 0, Sqrt returns NaN, so R1, R2 and prd are NaN and every comparison on them
-        ' is False. That is why the branches for negative sign never test prd.
-        R1 = (-b + Sqrt(sign)) / (2 * a) : Y1 = 0 : R2 = (-b - Sqrt(sign)) / (2 * a) : Y2 = 0
+        'Calculate Discriminant, Prod of Roots, R1, R2 
+        disc = b ^ 2 - 4 * a * c
+        ' When disc < 0, Sqrt returns NaN, so R1, R2 and prd are NaN and every comparison on them
+        ' is False. That is why the branches for negative disc never test prd.
+        R1 = (-b + Sqrt(disc)) / (2 * a) : Y1 = 0 : R2 = (-b - Sqrt(disc)) / (2 * a) : Y2 = 0
         prd = (R1 * R2)
         ' The vertex is taken from a and b directly rather than from the roots, so it stays real
-        ' when sign < 0.
+        ' when disc < 0.
         Vx = (-b) / (2 * a) : Vy = a * Vx ^ 2 + b * Vx + c
         'Draw based on necessary conditions
 
         'Case1 
-        If sign > 0 And a > 0 And prd > 0 And Vx > 0 Then
+        If disc > 0 And a > 0 And prd > 0 And Vx > 0 Then
 
 
             P1.Location = New Point(459, 196)
@@ -43,21 +43,21 @@ Public Class Graphing
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
 
             'Case 2
-        ElseIf sign = 0 And a > 0 And Vx > 0 And Vy = 0 Then
+        ElseIf disc = 0 And a > 0 And Vx > 0 And Vy = 0 Then
 
             V.Location = New Point(413, 196)
             show_V()
             PB.Image = My.Resources.Case2
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
             'Case 3
-        ElseIf sign < 0 And a > 0 And Vx > 0 And Vy > 0 Then
+        ElseIf disc < 0 And a > 0 And Vx > 0 And Vy > 0 Then
             V.Location = New Point(411, 169)
 
             show_V()
             PB.Image = My.Resources.Case3
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
             'case 4
-        ElseIf sign > 0 And a < 0 And prd > 0 And Vx > 0 Then
+        ElseIf disc > 0 And a < 0 And prd > 0 And Vx > 0 Then
 
             P1.Location = New Point(457, 196)
             P2.Location = New Point(350, 196)
@@ -66,13 +66,13 @@ Public Class Graphing
             PB.Image = My.Resources.Case4
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
             'Case 5
-        ElseIf sign = 0 And a < 0 And Vx > 0 And Vy = 0 Then
+        ElseIf disc = 0 And a < 0 And Vx > 0 And Vy = 0 Then
             V.Location = New Point(408, 196)
             show_V()
             PB.Image = My.Resources.Case5
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
             'Case 6
-        ElseIf sign < 0 And a < 0 And Vx > 0 And Vy > 0 Then
+        ElseIf disc < 0 And a < 0 And Vx > 0 And Vy > 0 Then
             V.Location = New Point(403, 8)
 
             show_V()
@@ -80,7 +80,7 @@ Public Class Graphing
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
 
             'case 7
-        ElseIf sign < 0 And a > 0 And Vx > 0 And Vy < 0 Then
+        ElseIf disc < 0 And a > 0 And Vx > 0 And Vy < 0 Then
             V.Location = New Point(412, 373)
 
             show_V()
@@ -88,7 +88,7 @@ Public Class Graphing
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
 
             'Case 8
-        ElseIf sign < 0 And a < 0 And Vx > 0 And Vy < 0 Then
+        ElseIf disc < 0 And a < 0 And Vx > 0 And Vy < 0 Then
             V.Location = New Point(403, 211)
 
             show_V()
@@ -96,7 +96,7 @@ Public Class Graphing
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
 
             'case 9
-        ElseIf sign > 0 And a < 0 And prd > 0 And Vx < 0 Then
+        ElseIf disc > 0 And a < 0 And prd > 0 And Vx < 0 Then
             P1.Location = New Point(181, 196)
             P2.Location = New Point(91, 196)
             V.Location = New Point(135, 132)
@@ -105,7 +105,7 @@ Public Class Graphing
             PB.Image = My.Resources.case9
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
             'case 10
-        ElseIf sign > 0 And a > 0 And prd > 0 And Vx < 0 Then
+        ElseIf disc > 0 And a > 0 And prd > 0 And Vx < 0 Then
             P1.Location = New Point(188, 196)
             P2.Location = New Point(93, 196)
             V.Location = New Point(142, 266)
@@ -113,14 +113,14 @@ Public Class Graphing
             PB.Image = My.Resources.case10
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
             'Case 11
-        ElseIf sign = 0 And a > 0 And Vx < 0 And Vy = 0 Then
+        ElseIf disc = 0 And a > 0 And Vx < 0 And Vy = 0 Then
             V.Location = New Point(130, 196)
             show_V()
             PB.Image = My.Resources.case11
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
 
             'Case 12
-        ElseIf sign = 0 And a < 0 And Vx < 0 And Vy = 0 Then
+        ElseIf disc = 0 And a < 0 And Vx < 0 And Vy = 0 Then
             V.Location = New Point(126, 196)
 
             show_V()
@@ -128,14 +128,14 @@ Public Class Graphing
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
 
             'case 13
-        ElseIf sign < 0 And a > 0 And Vx < 0 And Vy > 0 Then
+        ElseIf disc < 0 And a > 0 And Vx < 0 And Vy > 0 Then
             V.Location = New Point(131, 177)
 
             show_V()
             PB.Image = My.Resources.case13
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
             'case 14
-        ElseIf sign < 0 And a < 0 And Vx < 0 And Vy > 0 Then
+        ElseIf disc < 0 And a < 0 And Vx < 0 And Vy > 0 Then
             V.Location = New Point(120, 13)
 
             show_V()
@@ -143,14 +143,14 @@ Public Class Graphing
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
 
             'case 15
-        ElseIf sign < 0 And a < 0 And Vx < 0 And Vy < 0 Then
+        ElseIf disc < 0 And a < 0 And Vx < 0 And Vy < 0 Then
             V.Location = New Point(123, 216)
 
             show_V()
             PB.Image = My.Resources.case15
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
             'Case 16
-        ElseIf sign < 0 And a > 0 And Vx < 0 And Vy < 0 Then
+        ElseIf disc < 0 And a > 0 And Vx < 0 And Vy < 0 Then
             V.Location = New Point(131, 382)
 
             show_V()
@@ -158,7 +158,7 @@ Public Class Graphing
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
 
             'case 17
-        ElseIf sign > 0 And a > 0 And prd < 0 And Vx > 0 Then
+        ElseIf disc > 0 And a > 0 And prd < 0 And Vx > 0 Then
             P1.Location = New Point(332, 196)
             P2.Location = New Point(245, 196)
             V.Location = New Point(290, 257)
@@ -168,7 +168,7 @@ Public Class Graphing
             PB.Image = My.Resources.case17
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
             'case 18
-        ElseIf sign > 0 And a < 0 And prd < 0 And Vx > 0 Then
+        ElseIf disc > 0 And a < 0 And prd < 0 And Vx > 0 Then
             P1.Location = New Point(341, 196)
             P2.Location = New Point(228, 196)
             V.Location = New Point(281, 95)
@@ -178,7 +178,7 @@ Public Class Graphing
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
 
             'case 19
-        ElseIf sign > 0 And a > 0 And prd < 0 And Vx < 0 Then
+        ElseIf disc > 0 And a > 0 And prd < 0 And Vx < 0 Then
             P1.Location = New Point(296, 196)
             P2.Location = New Point(209, 196)
             V.Location = New Point(253, 256)
@@ -189,7 +189,7 @@ Public Class Graphing
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
 
             'Case 20
-        ElseIf sign > 0 And a < 0 And prd < 0 And Vx < 0 Then
+        ElseIf disc > 0 And a < 0 And prd < 0 And Vx < 0 Then
             P1.Location = New Point(305, 196)
             P2.Location = New Point(192, 196)
             V.Location = New Point(246, 95)
@@ -198,7 +198,7 @@ Public Class Graphing
             PB.Image = My.Resources.case20
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
             'case 27
-        ElseIf sign > 0 And a > 0 And prd = 0 And Vx < 0 Then
+        ElseIf disc > 0 And a > 0 And prd = 0 And Vx < 0 Then
             P1.Location = New Point(271, 196)
             P2.Location = New Point(168, 196)
             V.Location = New Point(222, 279)
@@ -207,7 +207,7 @@ Public Class Graphing
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
 
             'case 28
-        ElseIf sign > 0 And a > 0 And prd = 0 And Vx > 0 Then
+        ElseIf disc > 0 And a > 0 And prd = 0 And Vx > 0 Then
             P1.Location = New Point(373, 196)
             P2.Location = New Point(271, 196)
             V.Location = New Point(324, 279)
@@ -215,7 +215,7 @@ Public Class Graphing
             PB.Image = My.Resources.case28
             mono = "Decrease ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Increase ; x ϵ ]" & Vx & ",∞["
             'Case 29
-        ElseIf sign > 0 And a < 0 And prd = 0 And Vx > 0 Then
+        ElseIf disc > 0 And a < 0 And prd = 0 And Vx > 0 Then
             P1.Location = New Point(372, 196)
             P2.Location = New Point(271, 196)
             V.Location = New Point(321, 118)
@@ -223,7 +223,7 @@ Public Class Graphing
             PB.Image = My.Resources.case29
             mono = "Increase ; x ϵ ]-∞," & Vx.ToString("0.###") & "[" & vbNewLine & "Decrease ; x ϵ ]" & Vx & ",∞["
             'Case 30
-        ElseIf sign > 0 And a < 0 And prd = 0 And Vx < 0 Then
+        ElseIf disc > 0 And a < 0 And prd = 0 And Vx < 0 Then
             P1.Location = New Point(271, 196)
             P2.Location = New Point(172, 196)
             V.Location = New Point(221, 118)
@@ -385,7 +385,7 @@ Public Class Graphing
     ''' When c = 0 neither branch matches and the picture is left unchanged, but mono and the
     ''' tooltip are still set.
     ''' </summary>
-    Function Draw_Consant(ByVal c As Double) As String
+    Function Draw_Constant(ByVal c As Double) As String
         If c > 0 Then
             V.Location = New Point(271, 91)
             show_V()

@@ -768,20 +768,20 @@ Public Class Lattice
     'ROUTE Changing User Label's Color 
     Public Sub Change_LabelColor()
         ' Late-bound: every child of these panels is a Label, so ForeColor resolves at run time.
-        For Each txtbox As Object In Panel2.Controls
-            txtbox.forecolor = Label_Color
+        For Each lbl As Object In Panel2.Controls
+            lbl.forecolor = Label_Color
         Next
 
-        For Each txtbox As Object In Panel3.Controls
-            txtbox.forecolor = Label_Color
+        For Each lbl As Object In Panel3.Controls
+            lbl.forecolor = Label_Color
         Next
 
-        For Each txtbox As Object In Panel4.Controls
-            txtbox.forecolor = Label_Color
+        For Each lbl As Object In Panel4.Controls
+            lbl.forecolor = Label_Color
         Next
 
-        For Each txtbox As Object In Panel5.Controls
-            txtbox.forecolor = Label_Color
+        For Each lbl As Object In Panel5.Controls
+            lbl.forecolor = Label_Color
         Next
     End Sub
 

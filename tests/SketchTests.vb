@@ -38,7 +38,7 @@ Public Class SketchTests
             Assert.False(g.V.Visible)
             Assert.Equal("Increase in R", g.Draw_Linear(3, 0))
             Assert.True(g.V.Visible AndAlso Not g.P1.Visible)
-            Assert.Equal("Constant in R", g.Draw_Consant(-2))
+            Assert.Equal("Constant in R", g.Draw_Constant(-2))
             Assert.Equal(New Point(271, 301), g.V.Location)
         End Using
     End Sub
