@@ -31,7 +31,7 @@ Partial Public Class Form1
                 ' then put back before returning. At the start of the text "+" falls through and
                 ' returns Nothing.
                 Case "+"
-                    If TxtEqutn.SelectionStart <> 0 And TxtEqutn.SelectionStart <> 0 Then
+                    If TxtEqutn.SelectionStart <> 0 Then
                         TxtEqutn.Select(TxtEqutn.SelectionStart - 1, 1)
                         If TxtEqutn.SelectedText = "+" Or TxtEqutn.SelectedText = "-" Or IsNumeric(TxtEqutn.SelectedText) Then
                             TxtEqutn.Select(TxtEqutn.SelectionStart + 1, 0)
@@ -310,43 +310,41 @@ Partial Public Class Form1
             ' PrntFrm is used only as a layout template. Each control's position is scaled from
             ' form size to page size. For example, X = 320 on a 640-wide form with an 850-wide
             ' page is drawn at 425. Its picture was chosen when the print button was pressed.
-            Dim PrntFrmINSTANCE As PrntFrm = PrntFrm
             'getting the same text and data. 
-            PrntFrmINSTANCE.LblShw.Text = LblShw.Text
-            PrntFrmINSTANCE.smaller.Text = smaller.Text
-            PrntFrmINSTANCE.equal.Text = equal.Text
-            PrntFrmINSTANCE.bigger.Text = bigger.Text
-            PrntFrmINSTANCE.Range.Text = Range.Text
-            PrntFrmINSTANCE.mono.Text = mono.Text
-            PrntFrmINSTANCE.sym.Text = sym.Text
-            PrntFrmINSTANCE.cmplxrt1.Text = cmplxrt1.Text
-            PrntFrmINSTANCE.cmplxrt2.Text = cmplxrt2.Text
-            PrntFrmINSTANCE.even_odd.Text = even_odd.Text
-            PrntFrmINSTANCE.derivative.Text = derivative.Text
-            For Each x In PrntFrmINSTANCE.Controls
+            PrntFrm.LblShw.Text = LblShw.Text
+            PrntFrm.smaller.Text = smaller.Text
+            PrntFrm.equal.Text = equal.Text
+            PrntFrm.bigger.Text = bigger.Text
+            PrntFrm.Range.Text = Range.Text
+            PrntFrm.mono.Text = mono.Text
+            PrntFrm.sym.Text = sym.Text
+            PrntFrm.cmplxrt1.Text = cmplxrt1.Text
+            PrntFrm.cmplxrt2.Text = cmplxrt2.Text
+            PrntFrm.even_odd.Text = even_odd.Text
+            PrntFrm.derivative.Text = derivative.Text
+            For Each x In PrntFrm.Controls
                 ' Control.ToString begins with the type name, which picks out labels and buttons.
                 ' LblShw is a Button, so the expression is printed as well.
                 If x.ToString.Contains("Label") Or x.ToString.Contains("Button") Then _
-                  e.Graphics.DrawString(x.Text, x.Font, Brushes.Black, e.PageBounds.Width * x.Location.X / PrntFrmINSTANCE.Width, e.PageBounds.Height * x.Location.Y / PrntFrmINSTANCE.Height)
+                  e.Graphics.DrawString(x.Text, x.Font, Brushes.Black, e.PageBounds.Width * x.Location.X / PrntFrm.Width, e.PageBounds.Height * x.Location.Y / PrntFrm.Height)
             Next
             'Printing the Graph
             Dim xo, yo As Single
-            xo = e.PageBounds.Width * PrntFrmINSTANCE.PictureBox1.Location.X / PrntFrmINSTANCE.Width
-            yo = e.PageBounds.Height * PrntFrmINSTANCE.PictureBox1.Location.Y / PrntFrmINSTANCE.Height
+            xo = e.PageBounds.Width * PrntFrm.PictureBox1.Location.X / PrntFrm.Width
+            yo = e.PageBounds.Height * PrntFrm.PictureBox1.Location.Y / PrntFrm.Height
             ' Only the position is scaled. The image is drawn at its own size.
-            e.Graphics.DrawImage(PrntFrmINSTANCE.PictureBox1.BackgroundImage, xo, yo)
+            e.Graphics.DrawImage(PrntFrm.PictureBox1.BackgroundImage, xo, yo)
 
 
-            xo = e.PageBounds.Width * PrntFrmINSTANCE.pbars.Location.X / PrntFrmINSTANCE.Width
-            yo = e.PageBounds.Height * PrntFrmINSTANCE.pbars.Location.Y / PrntFrmINSTANCE.Height
-            e.Graphics.DrawImage(PrntFrmINSTANCE.pbars.BackgroundImage, xo, yo)
+            xo = e.PageBounds.Width * PrntFrm.pbars.Location.X / PrntFrm.Width
+            yo = e.PageBounds.Height * PrntFrm.pbars.Location.Y / PrntFrm.Height
+            e.Graphics.DrawImage(PrntFrm.pbars.BackgroundImage, xo, yo)
 
 
-            xo = e.PageBounds.Width * PrntFrmINSTANCE.PictureBox3.Location.X / PrntFrmINSTANCE.Width
-            yo = e.PageBounds.Height * PrntFrmINSTANCE.PictureBox3.Location.Y / PrntFrmINSTANCE.Height
-            e.Graphics.DrawImage(PrntFrmINSTANCE.PictureBox3.BackgroundImage, xo, yo)
+            xo = e.PageBounds.Width * PrntFrm.PictureBox3.Location.X / PrntFrm.Width
+            yo = e.PageBounds.Height * PrntFrm.PictureBox3.Location.Y / PrntFrm.Height
+            e.Graphics.DrawImage(PrntFrm.PictureBox3.BackgroundImage, xo, yo)
 
-            PrntFrmINSTANCE = Nothing
             ' The whole report fits on one page.
             e.HasMorePages = False
         Catch ex As Exception
@@ -382,7 +380,7 @@ Partial Public Class Form1
 #Region ":: Table Display"
     Private Sub Mk_Tbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mk_Tbl.Click
         ' Quote characters are removed from the shown expression before it is passed to Table.
-        Table.ShowDialog(At, Bt, Ct, LblShw.Text.Replace(Chr(34), ""))
+        Table.ShowDialog(At, Bt, Ct, LblShw.Text.Replace(ControlChars.Quote, ""))
     End Sub
 #End Region
 #Region ":: TextChange"
@@ -457,10 +455,10 @@ Partial Public Class Form1
 #End Region
 #Region ":: Coordinate Max"
     Private Sub X_Y_Max_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles X_Max.KeyPress, Y_Max.KeyPress
-        ' Only digits and backspace get through. Setting KeyChar to Chr(0) drops the key, so no
+        ' Only digits and backspace get through. Setting KeyChar to vbNullChar drops the key, so no
         ' sign or decimal point can be typed.
         If Not IsNumeric(e.KeyChar) And e.KeyChar <> vbBack Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = vbNullChar
         End If
     End Sub
 #End Region

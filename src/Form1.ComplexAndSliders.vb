@@ -5,8 +5,8 @@ Partial Public Class Form1
         Dim ch As Char = e.KeyChar
         Try
             If ch = "i" Then
-                If TxtCmplx.Text.Contains("i") = True Then
-                    e.KeyChar = Chr(0)
+                If TxtCmplx.Text.Contains("i") Then
+                    e.KeyChar = vbNullChar
                 Else
                     e.KeyChar = ch
                 End If
@@ -16,7 +16,7 @@ Partial Public Class Form1
                 ' sign is refused after "+", "-" or "i", or anywhere but the end.
                 TxtCmplx.Select(TxtCmplx.SelectionStart - 1, TxtCmplx.SelectionStart)
                 If TxtCmplx.SelectedText = "+" Or TxtCmplx.SelectedText = "-" Or TxtCmplx.SelectedText = "i" Or TxtCmplx.SelectionStart + 1 < TxtCmplx.TextLength Then
-                    e.KeyChar = Chr(0)
+                    e.KeyChar = vbNullChar
                 End If
                 ' Putting the caret back at the end makes the accepted sign go in at the end
                 ' instead of replacing the selection made above.
@@ -27,23 +27,23 @@ Partial Public Class Form1
                 ' instead requires a nonzero caret.
                 TxtCmplx.Select(TxtCmplx.SelectionStart - 1, TxtCmplx.SelectionStart)
                 If TxtCmplx.SelectedText = "+" Or TxtCmplx.SelectedText = "-" Or TxtCmplx.SelectedText = "i" Or TxtCmplx.SelectionStart + 1 < TxtCmplx.TextLength Then
-                    e.KeyChar = Chr(0)
+                    e.KeyChar = vbNullChar
                 End If
                 TxtCmplx.Select(TxtCmplx.TextLength, 1)
             ElseIf IsNumeric(ch) Then
                 ' A digit is refused right after "i", keeping "i" the last character.
                 If TxtCmplx.Text(TxtCmplx.SelectionStart - 1) = "i" Then
-                    e.KeyChar = Chr(0)
+                    e.KeyChar = vbNullChar
                 End If
             Else
-                If e.KeyChar = Chr(8) Then
-                    e.KeyChar = Chr(8)
+                If e.KeyChar = vbBack Then
+                    e.KeyChar = vbBack
                 ElseIf e.KeyChar = "p" Then
                     e.KeyChar = ""
                     ' "p" plots instead of being typed.
                     BtnPlt.PerformClick()
                 Else
-                    e.KeyChar = Chr(0)
+                    e.KeyChar = vbNullChar
                 End If
             End If
         Catch ex As Exception
@@ -217,7 +217,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Function get_angle(ByVal a As Double, ByVal b As Double) As String
         Try
-            Dim α As Double = (180 * Math.Atan(b / a)) / 3.141592653589793
+            Dim α As Double = (180 * Math.Atan(b / a)) / Math.PI
             If a >= 0 And b >= 0 Then '1st
             ElseIf a <= 0 And b >= 0 Then '2nd
                 α = 180 + α
@@ -299,7 +299,7 @@ Partial Public Class Form1
 
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         ' The squared term keeps its "²" and becomes "x²".
-        My.Computer.Clipboard.SetText(TxtEqutn.Text.Replace("X", "x").Replace("X", "x"))
+        My.Computer.Clipboard.SetText(TxtEqutn.Text.Replace("X", "x"))
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
@@ -420,7 +420,7 @@ Partial Public Class Form1
             TxtEqutn.Text &= "+" & c
         End If
         If a = 0 And b = 0 And c = 0 Then
-            TxtEqutn.Text = 0
+            TxtEqutn.Text = "0"
         End If
 
         ' A leading "+" appears whenever a is zero.

@@ -40,7 +40,7 @@ Partial Public Class Form1
             ' Linear form aX+b: no X², a linear X, ends with a digit, and a sign after the first
             ' character.
             If Not TxtEqutn.Text.Contains(X2) And TxtEqutn.Text.Replace(X2, "").Contains("X") And IsNumeric(TxtEqutn.Text(TxtEqutn.Text.Length - 1)) And (TxtEqutn.Text.Remove(0, 1).Contains("+") Or TxtEqutn.Text.Remove(0, 1).Contains("-")) Then
-                Dim a, b, c As Double
+                Dim a, b As Double
                 a = Val(x)
                 ' Val stops at the first non-numeric character, so "X+3" or "-X+3" gives 0. The
                 ' key filter refuses a typed leading 0, so a 0 here means no coefficient was
@@ -87,10 +87,9 @@ Partial Public Class Form1
                 pos2 = x.Replace(X2, "  ").IndexOf("X")
                 term = x.Substring(pos1, pos2 - pos1).Replace("X", "")
 
-                ' A bare sign means an implicit coefficient. The String takes "1" or "-1" by
-                ' implicit conversion before Val reads it.
-                If term = "+" Then term = 1
-                If term = "-" Then term = -1
+                ' A bare sign means an implicit coefficient.
+                If term = "+" Then term = "1"
+                If term = "-" Then term = "-1"
 
                 b = Val(term)
                 ' c is read from after the linear X, so its sign comes with it: "+1" gives 1.
@@ -176,8 +175,8 @@ Partial Public Class Form1
                 pos2 = x.Replace(X2, "  ").IndexOf("X")
                 term = x.Substring(pos1, pos2 - pos1).Replace("X", "")
 
-                If term = "+" Then term = 1
-                If term = "-" Then term = -1
+                If term = "+" Then term = "1"
+                If term = "-" Then term = "-1"
 
                 b = Val(term)
                 c = 0
@@ -204,16 +203,13 @@ Partial Public Class Form1
 
             ' Form aX²+c: X² present, no linear X, ends with a digit.
             If TxtEqutn.Text.Contains(X2) And (Not TxtEqutn.Text.Replace(X2, "").Contains("X")) And IsNumeric(TxtEqutn.Text(TxtEqutn.Text.Length - 1)) And (TxtEqutn.Text.Remove(0, 1).Contains("+") Or TxtEqutn.Text.Remove(0, 1).Contains("-")) Then
-                Dim a, b, c As Double
+                Dim a, b As Double
                 a = Val(x)
                 If a = 0 And Not x(0) = "-" Then a = 1
                 If a = 0 And x(0) = "-" Then a = -1
                 term = x.Remove(0, x.IndexOf("²") + 1)
                 b = Val(term)
 
-                Dim c1, c2 As Double
-
-                c1 = Sqrt(-b / a) : c2 = -Sqrt(-b / a)
 
                 monotony = Graphing1.Draw_SemiQuad(a, b)
                 Solve_Quadratic(a, 0, b)
@@ -230,9 +226,7 @@ Partial Public Class Form1
                             imag_r = Sqrt(4 * At * Ct)
                             imag_r = imag_r / (2 * At)
                             cmplxrt1.Text = imag_r.ToString("0.#####") + " i"
-                            ' The multiplication converts the formatted string back to a number,
-                            ' and that number is then joined to " i".
-                            cmplxrt2.Text = (-1 * imag_r.ToString("0.#####")) & " i"
+                            cmplxrt2.Text = (-imag_r).ToString("0.#####") & " i"
 
                         Case Is > 0.0#
                             Lattice1.Graph(At, 0, Ct, Lattice.Func_type.Quad_2R)
@@ -247,7 +241,7 @@ Partial Public Class Form1
                         imag_r = Sqrt(4 * At * Ct)
                         imag_r = imag_r / (2 * At)
                         cmplxrt1.Text = imag_r.ToString("0.#####") + " i"
-                        cmplxrt2.Text = (-1 * imag_r.ToString("0.#####")) & " i"
+                        cmplxrt2.Text = (-imag_r).ToString("0.#####") & " i"
                     Else
                         cmplxrt1.Text = Nothing
                         cmplxrt2.Text = Nothing
@@ -258,15 +252,13 @@ Partial Public Class Form1
                 Dim vertexY As Double = (At * vertexX ^ 2) + (Bt * vertexX) + Ct
                 Range.Text = Get_Quad_Rng(a, vertexY)
 
-                Dim symmetry As Double
-                symmetry = (-b) / (2 * a)
                 sym.Text = "Y-axis" : even_odd.Text = "ƒ is even"
                 derivative.Text = (2 * At).ToString() + "x" : Exit Sub
             End If
 
             ' Form aX² alone: the text ends with "²".
             If TxtEqutn.Text.Contains(X2) And Not TxtEqutn.Text.Replace(X2, "").Contains("X") And Not IsNumeric(TxtEqutn.Text(TxtEqutn.Text.Length - 1)) Then
-                Dim a, b, c As Double
+                Dim a As Double
                 a = Val(x)
                 If a = 0 And Not x(0) = "-" Then a = 1
                 If a = 0 And x(0) = "-" Then a = -1
@@ -284,17 +276,13 @@ Partial Public Class Form1
                 Dim vertexY As Double = (At * vertexX ^ 2) + (Bt * vertexX) + Ct
                 Range.Text = Get_Quad_Rng(a, vertexY)
 
-                Dim symmetry As Double
-                symmetry = (-b) / (2 * a)
                 sym.Text = "Y-axis" : cmplxrt1.Text = Nothing : cmplxrt2.Text = Nothing : even_odd.Text = "ƒ is even"
-                Dim sign As String : sign = Nothing
-                If Bt > 0.0# Then sign = "+"
                 derivative.Text = (2 * At).ToString() + "x" : Exit Sub
             End If
 
             ' Form aX alone: the text ends with X.
             If Not TxtEqutn.Text.Contains(X2) And TxtEqutn.Text.Replace(X2, "").Contains("X") And Not IsNumeric(TxtEqutn.Text(TxtEqutn.Text.Length - 1)) Then
-                Dim a, b, c As Double
+                Dim a As Double
                 a = Val(x)
                 If a = 0 And Not x(0) = "-" Then a = 1
                 If a = 0 And x(0) = "-" Then a = -1
@@ -309,7 +297,7 @@ Partial Public Class Form1
                 Else
                     Lattice1.Graph(At, Bt, Ct, Val(X_Max.Text), Val(Y_Max.Text))
                 End If
-                Range.Text = "R" : Dim symmetry As Double : symmetry = (-b) / (2 * a)
+                Range.Text = "R"
                 sym.Text = "(0,0)" : cmplxrt1.Text = Nothing : cmplxrt2.Text = Nothing : even_odd.Text = "ƒ is odd"
                 derivative.Text = Bt.ToString() : Exit Sub
             End If
@@ -413,7 +401,7 @@ Partial Public Class Form1
             End If
 
             'Handeling "Backspace" Key:
-            If e.KeyChar = ChrW(8) Then
+            If e.KeyChar = vbBack Then
                 Err.Text = Nothing : Exit Sub
             End If
 
@@ -451,15 +439,15 @@ Partial Public Class Form1
 
     Private Sub AddX2(ByVal pos As Integer)
         TxtEqutn.Text = TxtEqutn.Text.Insert(pos, X2)
-        ' X² is two characters long, so the caret lands right after it.
-        TxtEqutn.Select(pos + 2, 0)
+        ' The caret lands right after X².
+        TxtEqutn.Select(pos + X2.Length, 0)
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             ' A backspace takes the accepting path, which clears Err.Text unless Caps Lock is on.
             ' The event args are never passed to the box, so its text does not change.
-            TxtEqutn_KeyPress(sender, New KeyPressEventArgs(ChrW(8)))
+            TxtEqutn_KeyPress(sender, New KeyPressEventArgs(vbBack))
         Catch ex As Exception
         End Try
     End Sub

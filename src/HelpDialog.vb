@@ -19,7 +19,7 @@ Public Class HelpDialog
         ' Matches on the designer's node Name, not the Text, and names do not follow display order
         ' ("6" is contact, "7" is thanks). "Other Options" is named "Node3", so it falls to Case
         ' Else and clears the text box.
-        Select Case CStr(e.Node.Name)
+        Select Case e.Node.Name
             Case "1"
                 Me.TextBox1.Text = Write_Text
             Case "2"
@@ -40,7 +40,7 @@ Public Class HelpDialog
         ' Turns the literal "\n" into CR LF and "\t" into a tab, because the multiline TextBox
         ' only breaks lines on CR LF. Text set to Nothing reads back as an empty string, so
         ' Replace still works after Case Else.
-        Me.TextBox1.Text = Me.TextBox1.Text.Replace("\n", Chr(13) & Chr(10)).Replace("\t", Chr(9))
+        Me.TextBox1.Text = Me.TextBox1.Text.Replace("\n", vbCrLf).Replace("\t", vbTab)
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click

@@ -180,8 +180,8 @@ Public Class Lattice
                 Case Func_type.Linear
 
                     ' calculate the roots of the linear funtion
-                    Dim R1 As Double = CDbl((-c / b).ToString())
-                    Dim R2 As Double = CDbl(c.ToString())
+                    Dim R1 As Double = -c / b
+                    Dim R2 As Double = c
 
                     ' setting the location of roots and vertex buttons
                     Dim r1x As Double = (-c / b)
@@ -286,7 +286,7 @@ Public Class Lattice
                         ReDim Pnt(20)
                         Dim i As Integer
                         For i = -10 To 10
-                            X_loc = 275 + (i * 27.5) / 1
+                            X_loc = 275 + i * 27.5
                             Y_value = (a * (i ^ 2)) + (b * i) + c
                             Y_loc = 200 - ((Y_value * 180) / max_Y)
                             'draw the point 
@@ -813,7 +813,7 @@ Public Class Lattice
         ' Atan only returns -90 to 90 degrees, and the cases below move the result into 0 to 360
         ' by quadrant. With a = 0 the division gives an infinity and Atan returns 90 or -90, so b
         ' < 0 ends as 270.
-        angle = 180 * Math.Atan(Y_loc / X_loc) / 3.141592653589793
+        angle = 180 * Math.Atan(Y_loc / X_loc) / Math.PI
 
         ' getting the argument
         If a >= 0 And b >= 0 Then

@@ -112,8 +112,8 @@ Public Class Table
     End Sub
 
     Private Sub Txt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtStrt.KeyPress, TxtStp.KeyPress, TxtLst.KeyPress
-        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "." And Not e.KeyChar = "-" Then
-            e.KeyChar = Chr(0)
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = vbBack And Not e.KeyChar = "." And Not e.KeyChar = "-" Then
+            e.KeyChar = vbNullChar
         End If
     End Sub
 
