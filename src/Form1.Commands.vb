@@ -116,6 +116,8 @@ Partial Public Class Form1
 
     Private Sub NumClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumClear.Click
         TxtEqutn.Clear()
+        ' A caret placed now keeps the next key's Focus() from selecting, and so replacing, its text.
+        TxtEqutn.Select(0, 0)
     End Sub
 
     Private Sub NumDel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NumDel.Click

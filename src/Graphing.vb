@@ -411,9 +411,10 @@ Public Class Graphing
         V.Visible = True
     End Sub
     Private Sub Graph_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Markers and labels stay hidden until a Draw_ function shows them.
-        P1.Visible = False : P2.Visible = False : V.Visible = False : LblP1.Visible = False
-        LblP2.Visible = False : LblV.Visible = False
+        ' Markers stay hidden until a Draw_ function shows them with its picture, which may come
+        ' first: Load runs only when the tab is first shown. The labels stay hidden.
+        If PB.Image Is Nothing Then P1.Visible = False : P2.Visible = False : V.Visible = False
+        LblP1.Visible = False : LblP2.Visible = False : LblV.Visible = False
 
 
         ' PB is stretched over the whole control. It was added last to Controls, so it lies behind

@@ -2,10 +2,12 @@ Public Class SketchTests
     <Fact>
     Sub The_sketch_places_its_markers_by_case_and_Clear_empties_it()
         Using f = ShowForm1()
-            f.TabControl1.SelectTab(1)
             Dim g = f.Graphing1
             f.TxtEqutn.Text = "X²-5X+6"
             f.Untie.PerformClick()
+            Dim tab = f.TabControl1.GetTabRect(1)
+            ClickAt(f.TabControl1, New Point(tab.X + tab.Width \ 2, tab.Y + tab.Height \ 2), 1)
+            Assert.Same(f.TabControl1.TabPages(1), f.TabControl1.SelectedTab)
             Assert.Equal(New Point(459, 196), g.P1.Location)
             Assert.Equal(New Point(411, 275), g.V.Location)
             Assert.True(g.P1.Visible AndAlso g.P2.Visible AndAlso g.V.Visible)

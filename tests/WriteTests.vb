@@ -46,9 +46,13 @@ Public Class WriteTests
             f.TxtEqutn.Text &= "12345678901234"
             f.Num5.PerformClick()
             Assert.Equal(21, f.TxtEqutn.TextLength)
-            Invoke(f, "NumClear_Click", f.NumClear, EventArgs.Empty)
+            ClickAt(f.NumClear, New Point(f.NumClear.Width \ 2, f.NumClear.Height \ 2), 1)
             Assert.Equal("", f.TxtEqutn.Text)
             Assert.False(f.CopyToolStripMenuItem.Enabled)
+            For Each b In {f.NumX2, f.NumMinus, f.Num4}
+                ClickAt(b, New Point(b.Width \ 2, b.Height \ 2), 1)
+            Next
+            Assert.Equal("X²-4", f.TxtEqutn.Text)
         End Using
     End Sub
 End Class
